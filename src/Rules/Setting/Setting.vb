@@ -1,0 +1,115 @@
+Imports DataAccess
+
+Namespace Rules.Setting
+Public Module Common
+
+#Region "Property"
+	Public EntityName As String = "ElsaVan"
+	Public EntityDescription As String = "Gestione banche"
+
+    Private Function GetSetting(ByVal Name As String, Optional ByVal CommandConnection As CommandConnection = Nothing) As Data.Setting.SettingsDataTable
+        Rules.Security.Common.HavePermission(Rules.Security.Common.Entity_Options, Rules.Security.Common.PermitionType.Write)
+
+        Dim bRoolBack As Boolean = False
+
+        Try
+            If IsNothing(CommandConnection) Then
+                bRoolBack = True
+                CommandConnection = New CommandConnection(SettingArchive.StringConnection)
+            End If
+
+            Dim DT As New Data.Setting.SettingsDataTable
+            ' Single quotes are doubled so a name like a'b becomes 'a''b' in the SQL literal.
+            GetSetting = DataAccess.cmdSelect(DT, "SELECT * FROM " & DT.TableName & " WHERE " & DT.SettingsNameColumn.Caption & "='" & Replace(Name, "'", "''") & "'", CommandConnection)
+
+            If bRoolBack Then CommandConnection.Transaction.Commit()
+        Catch ex As Exception
+            If bRoolBack Then CommandConnection.Transaction.Rollback()
+
+            Throw ex
+        Finally
+            If bRoolBack Then CommandConnection.Connection.Close()
+        End Try
+    End Function
+
+    Private Sub SetSetting(ByVal Name As String, ByVal Value As String)
+        Dim CC As New CommandConnection(SettingArchive.StringConnection)
+
+        Try
+            Dim DT As New Data.Setting.SettingsDataTable
+            ' The setting row must already exist; with no match Rows(0) throws and the transaction
+            ' is rolled back, so no row is ever inserted here.
+            DT = GetSetting(Name, CC)
+            DT.Rows(0)(DT.SettingsNameColumn.Caption) = Name
+            DT.Rows(0)(DT.SettingsValueColumn.Caption) = Value
+
+            DataAccess.cmdModify(DT, CC)
+            CC.Transaction.Commit()
+        Catch ex As Exception
+            CC.Transaction.Rollback()
+
+            Throw ex
+        Finally
+            CC.Connection.Close()
+        End Try
+    End Sub
+
+    Public Property CharacterCasing() As Integer
+		Get
+			Try
+				Dim DT As New Data.Setting.SettingsDataTable
+                Dim CC As New CommandConnection(SettingArchive.StringConnection)
+
+				' Any failure, including a missing row or a non-numeric value, makes the property
+				' read 0.
+				CharacterCasing = GetSetting("CharacterCasing", CC).Rows(0)(DT.SettingsValueColumn.Caption)
+
+				CC.Connection.Close()
+			Catch ex As Exception
+				CharacterCasing = 0
+			End Try
+		End Get
+		Set(ByVal Value As Integer)
+			SetSetting("CharacterCasing", Value)
+		End Set
+	End Property
+
+#End Region
+
+End Module
+
+
+Public Module SettingArchive
+    Public ArchiveCurrent As String
+    Private SettingPassword As String = "YOUR_SETTING_PASSWORD"
+    Private SettingArchiveName As String = "Setting"
+
+    Public SettingCommonFolder As String = "Common"
+    Public ArchiveEmptyFolder As String = "Empty"
+
+
+    Public Property ServerPath() As String
+        Get
+            ServerPath = String.Empty
+
+            ' When the key is missing ServerPath is empty, and the database path below becomes the
+            ' relative Common\Setting.mdb.
+            Dim Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\x-PLAN\WelleVel", True)
+            If Not IsNothing(Key) Then ServerPath = Key.GetValue("ServerPath")
+        End Get
+        Set(ByVal Value As String)
+            Dim Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\x-PLAN\WelleVel", True)
+            ' Writes nothing when the key does not exist.
+            If Not IsNothing(Key) Then Key.SetValue("ServerPath", Value)
+        End Set
+    End Property
+
+    Friend ReadOnly Property StringConnection() As String
+        Get
+            ' Example: ServerPath D:\Data gives Data Source=D:\Data\Common\Setting.mdb.
+            Return "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & IO.Path.Combine(IO.Path.Combine(Rules.Setting.SettingArchive.ServerPath, SettingCommonFolder), SettingArchiveName) & ".mdb;Jet OLEDB:Database Password=" & SettingPassword
+        End Get
+    End Property
+
+End Module
+End Namespace
