@@ -27,7 +27,7 @@ Public Class SearchGrid
 
 #Region "Methods"
 
-    Public Sub InsertItem(ByVal caption As String, ByVal DisplayMember As String, ByVal fieldvalue As String, Optional ByVal type As xPlanToolkit.Drawing.Format.Common.Value = xPlanToolkit.Drawing.Format.Common.Value.Equal, Optional ByVal DataSource As Data.DataTable = Nothing, Optional ByVal ValueMember As String = "", Optional ByVal SelectAll As Boolean = True)
+    Public Sub InsertItem(ByVal caption As String, ByVal DisplayMember As String, ByVal fieldvalue As String, Optional ByVal type As xPlanToolkit.Drawing.Format.Common.Value = xPlanToolkit.Drawing.Format.Common.Value.Equal, Optional ByVal DataSource As DataTable = Nothing, Optional ByVal ValueMember As String = "", Optional ByVal SelectAll As Boolean = True)
 
         Try
             Dim I As New Item(caption, DisplayMember, fieldvalue, type, DataSource, ValueMember, SelectAll)

@@ -22,7 +22,7 @@ Public Module Entity
         Try
             ' The loop is inside the Try, so an exception from one library stops the remaining
             ' libraries.
-            For Each li As LibraryInfo In Library.LoadedLibrarys
+            For Each li As LibraryInfo In Setup.Common.Library.LoadedLibrarys
                 Dim [lib] As ILibrary = CType(li.CreateInstance, ILibrary)
                 [lib].EntityModify(EntityName, SubEntityType, id)
             Next
@@ -42,7 +42,7 @@ Public Module Entity
         ' Stops at the first library that returns something other than None, so the order of
         ' LoadedLibrarys decides which library handles the entity.
         Try
-            For Each li As LibraryInfo In Library.LoadedLibrarys
+            For Each li As LibraryInfo In Setup.Common.Library.LoadedLibrarys
                 Dim [lib] As ILibrary = CType(li.CreateInstance, ILibrary)
                 Dim ret As DialogResult = [lib].EntityTrash(EntityName, SubEntityType, id)
                 If Not ret = DialogResult.None Then
@@ -59,7 +59,7 @@ Public Module Entity
     Public Sub EntityDelete(ByVal EntityName As String, ByVal SubEntityType As Integer, ByVal id As Integer)
         Try
             ' Every loaded library receives the delete, not just the one that owns the entity.
-            For Each li As LibraryInfo In Library.LoadedLibrarys
+            For Each li As LibraryInfo In Setup.Common.Library.LoadedLibrarys
                 Dim [lib] As ILibrary = CType(li.CreateInstance, ILibrary)
                 [lib].EntityDelete(EntityName, SubEntityType, id)
             Next
@@ -72,7 +72,7 @@ Public Module Entity
     Public Function EntityGetList(ByVal Filter As SearchFilter, ByVal EntityName As String, ByVal SubEntityType As String) As ElsaVan.Data.Common.EntityDataTable
         Dim ret As New ElsaVan.Data.Common.EntityDataTable
         Try
-            For Each li As LibraryInfo In Library.LoadedLibrarys
+            For Each li As LibraryInfo In Setup.Common.Library.LoadedLibrarys
                 Dim [lib] As ILibrary = CType(li.CreateInstance, ILibrary)
                 ret.Merge([lib].EntityGetList(Filter, EntityName, SubEntityType))
             Next
@@ -89,7 +89,7 @@ Public Module Entity
     ''' </summary>
     Public Sub EntityChange(ByVal EntityName As String, ByVal SubEntityType As Integer, ByVal IdDocument As Long, ByVal OwnerDocumentId As Long, ByVal Action As EntityChangeAction)
         Try
-            For Each li As LibraryInfo In Library.LoadedLibrarys
+            For Each li As LibraryInfo In Setup.Common.Library.LoadedLibrarys
                 Dim [lib] As ILibrary = CType(li.CreateInstance, ILibrary)
                 [lib].EntityChange(EntityName, SubEntityType, IdDocument, OwnerDocumentId, Action)
             Next

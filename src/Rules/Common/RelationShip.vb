@@ -11,7 +11,7 @@ Public Module RelationShip
     ''' </summary>
     Public Function Check(ByVal EntityName As String, ByVal SubEntityType As Integer, ByVal id As Long) As Data.Common.RelationShipDataTable
         Dim dt As New Data.Common.RelationShipDataTable()
-        For Each li As LibraryInfo In Library.LoadedLibrarys
+        For Each li As LibraryInfo In Setup.Common.Library.LoadedLibrarys
             Dim [lib] As ILibrary = CType(li.CreateInstance, ILibrary)
             dt.Merge([lib].RelationShipCheck(EntityName, SubEntityType, id))
         Next

@@ -37,7 +37,7 @@ Public Module Trash
         Rules.Security.Common.HavePermission(Security.Common.Entity_Trash, Security.Common.PermitionType.Read)
 
         Dim dt As New ElsaVan.Data.Common.TrashDataTable
-        For Each li As LibraryInfo In Library.LoadedLibrarys
+        For Each li As LibraryInfo In Setup.Common.Library.LoadedLibrarys
             ' Each call creates a new library instance, so no state is kept between calls.
             Dim [lib] As ILibrary = CType(li.CreateInstance, ILibrary)
             ' Merge combines rows that share a primary key, if the table defines one; otherwise
@@ -51,7 +51,7 @@ Public Module Trash
         ' Write permission is required both to restore and to permanently delete.
         Rules.Security.Common.HavePermission(Security.Common.Entity_Trash, Security.Common.PermitionType.Write)
 
-        For Each li As LibraryInfo In Library.LoadedLibrarys
+        For Each li As LibraryInfo In Setup.Common.Library.LoadedLibrarys
             Dim [lib] As ILibrary = CType(li.CreateInstance, ILibrary)
             [lib].TrashUndo(EntityName, SubEntityType, id)
         Next
@@ -60,7 +60,7 @@ Public Module Trash
     Public Sub Delete(ByVal EntityName As String, ByVal SubEntityType As Integer, ByVal id As Long)
         Rules.Security.Common.HavePermission(Security.Common.Entity_Trash, Security.Common.PermitionType.Write)
 
-        For Each li As LibraryInfo In Library.LoadedLibrarys
+        For Each li As LibraryInfo In Setup.Common.Library.LoadedLibrarys
             Dim [lib] As ILibrary = CType(li.CreateInstance, ILibrary)
             ' Permanent removal goes through the general EntityDelete, not a trash-specific
             ' library method.

@@ -51,7 +51,39 @@ Partial Public Module Feature
     End Function
 
 
-    Friend Sub Modify(ByVal Description As String, ByVal IdType As xPlanToolkit.Drawing.Format.Common.Value, ByVal Id As Int64, ByVal CommandConnection As Global.DataAccess.CommandConnection)
+    Friend Function AddNew(ByVal Description As String, ByVal IdType As xPlanToolkit.Drawing.Format.Common.Value, ByVal CommandConnection As CommandConnection) As Int64
+        Rules.Security.Common.HavePermission(Rules.Security.Common.Entity_Options, Rules.Security.Common.PermitionType.Write)
+
+        Dim bRoolBack As Boolean = False
+
+        Try
+            If IsNothing(CommandConnection) Then
+                bRoolBack = True
+                CommandConnection = New CommandConnection(SettingArchive.StringConnection)
+            End If
+
+            Dim DT As New Data.Setting.FeatureDataTable
+            Dim Row As Data.Setting.FeatureRow = DT.NewRow
+            With Row
+                .Description = Description
+                .IdType = IdType
+                .Type = GetFeature_TypeString(IdType)
+            End With
+            DT.Rows.Add(Row)
+
+            AddNew = DataAccess.cmdInsert(DT, CommandConnection)
+
+            If bRoolBack Then CommandConnection.Transaction.Commit()
+        Catch ex As Exception
+            If bRoolBack Then CommandConnection.Transaction.Rollback()
+
+            Throw ex
+        Finally
+            If bRoolBack Then CommandConnection.Connection.Close()
+        End Try
+    End Function
+
+    Friend Sub Modify(ByVal Description As String, ByVal IdType As xPlanToolkit.Drawing.Format.Common.Value, ByVal Id As Int64, ByVal CommandConnection As DataAccess.CommandConnection)
         Rules.Security.Common.HavePermission(Rules.Security.Common.Entity_Options, Security.Common.PermitionType.Write)
 
         Dim bRoolBack As Boolean = False

@@ -24,7 +24,7 @@ Namespace Rules.Setting
         Friend Function AddNew(ByVal IdFeature As Long, ByVal Value As String, ByVal CommandConnection As DataAccess.CommandConnection) As Long
             ' This check runs before the Try, so a refused permission throws before any connection
             ' is opened and there is nothing to roll back.
-            Common.HavePermission(Common.Entity_Options, Common.PermitionType.Write)
+            Security.Common.HavePermission(Security.Common.Entity_Options, Security.Common.PermitionType.Write)
             Dim RollbackOnError As Boolean = False
             Try
                 ' RollbackOnError records that this call owns the connection. A borrowed
@@ -56,7 +56,7 @@ Namespace Rules.Setting
         End Sub
 
         Friend Sub Modify(ByVal IdFeature As Long, ByVal Value As String, ByVal Id As Long, ByVal CommandConnection As DataAccess.CommandConnection)
-            Common.HavePermission(Common.Entity_Options, Common.PermitionType.Write)
+            Security.Common.HavePermission(Security.Common.Entity_Options, Security.Common.PermitionType.Write)
             Dim RollbackOnError As Boolean = False
             Try
                 If IsNothing(CommandConnection) Then RollbackOnError = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
@@ -85,7 +85,7 @@ Namespace Rules.Setting
         End Sub
 
         Friend Sub DeleteFromFeature(ByVal IdFeature As Long, ByVal CommandConnection As DataAccess.CommandConnection)
-            Common.HavePermission(Common.Entity_Options, Common.PermitionType.Write)
+            Security.Common.HavePermission(Security.Common.Entity_Options, Security.Common.PermitionType.Write)
             Dim RollbackOnError As Boolean = False
 
             Try
@@ -110,7 +110,7 @@ Namespace Rules.Setting
         End Sub
 
         Friend Sub Delete(ByVal Id As Integer, ByVal CommandConnection As DataAccess.CommandConnection)
-            Common.HavePermission(Common.Entity_Options, Common.PermitionType.Write)
+            Security.Common.HavePermission(Security.Common.Entity_Options, Security.Common.PermitionType.Write)
             Dim RollbackOnError As Boolean = False
             Try
                 If IsNothing(CommandConnection) Then RollbackOnError = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)

@@ -107,7 +107,7 @@ Public Module SettingArchive
     Friend ReadOnly Property StringConnection() As String
         Get
             ' Example: ServerPath D:\Data gives Data Source=D:\Data\Common\Setting.mdb.
-            Return "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & IO.Path.Combine(IO.Path.Combine(Rules.Setting.SettingArchive.ServerPath, SettingCommonFolder), SettingArchiveName) & ".mdb;Jet OLEDB:Database Password=" & SettingPassword
+            Return "Data Source=" & IO.Path.Combine(IO.Path.Combine(Rules.Setting.SettingArchive.ServerPath, SettingCommonFolder), SettingArchiveName) & ".mdb"
         End Get
     End Property
 

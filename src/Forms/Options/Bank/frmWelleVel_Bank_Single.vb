@@ -65,7 +65,7 @@ Public Class frmWelleVel_Bank_Single
 
             ' Only the first returned row is used. Any error is shown in a dialog and the form
             ' stays open with whatever fields were already filled.
-            Dim c As Common_WelleVel_BankRow = Common_WelleVel_Bank.GetSingle(m_Id)(0)
+            Dim c As Common_WelleVel_BankRow = Rules.Common.Common_WelleVel_Bank.GetSingle(m_Id)(0)
 
             txtName.Text = c.NameComplete
             txtAddress.Text = c.AddressComplete
@@ -119,10 +119,10 @@ Public Class frmWelleVel_Bank_Single
                 ' Same test as the constructor: a positive id updates the existing record, zero or
                 ' less inserts a new one.
                 If m_Id > 0 Then
-                    Common_WelleVel_Bank.Modify(t)
+                    Rules.Common.Common_WelleVel_Bank.Modify(t)
 
                 Else
-                    Common_WelleVel_Bank.AddNew(t)
+                    Rules.Common.Common_WelleVel_Bank.AddNew(t)
 
                 End If
 
