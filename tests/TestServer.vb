@@ -12,16 +12,18 @@ Public Module TestServer
         If Ready Then Return
         Ready = True
         MakeServer(Folder)
+        Dim existed As Boolean = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\x-PLAN\WelleVel") IsNot Nothing
         Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\x-PLAN\WelleVel")
         key.SetValue("ServerPath", Folder)
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
-                                                            Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\x-PLAN\WelleVel", False)
+                                                            If existed Then key.DeleteValue("ServerPath", False) Else Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\x-PLAN\WelleVel", False)
                                                             Try
                                                                 IO.Directory.Delete(Folder, True)
                                                             Catch
                                                             End Try
                                                         End Sub
         LogInAdmin()
+        Rules.Setup.Common.Library = New Rules.Library(IO.Path.Combine(Folder, "Modules"), "ILibrary")
     End Sub
 
     Public Sub MakeServer(ByVal dir As String)
@@ -39,10 +41,20 @@ Public Module TestServer
         End Using
     End Sub
 
+    Private m_AdminId As Integer = 0
+
+    ' Found once, as the log-in finds it: GetListUsername leaves nobody logged in.
     Public Function AdminId() As Integer
-        Dim users = Rules.Security.Security_User.GetListUsername()
-        Return CInt(users.Select("Username = 'Admin'")(0)("Id"))
+        If m_AdminId = 0 Then m_AdminId = CInt(Rules.Security.Security_User.GetListUsername().Select("Username = 'Admin'")(0)("Id"))
+        Return m_AdminId
     End Function
+
+    ' Write permission for Admin on one more entity, as the user administration gives it.
+    Public Sub Grant(ByVal entityName As String)
+        Dim p As New Data.Security.Security_UserPermitionDataTable
+        p.AddSecurity_UserPermitionRow(AdminId(), entityName, "", Rules.Security.Common.PermitionType.Write, "")
+        Rules.Security.Security_UserPermition.AddNew(p)
+    End Sub
 
     Public Sub LogInAdmin()
         Rules.Security.Common.UserInfoCurrent = Rules.Security.Security_User.CheckLogin(AdminId(), "admin")
