@@ -4,7 +4,7 @@ Namespace xPlanToolkit.Windows.Form.MessageBox
     Public Class Dialog
         Inherits System.Windows.Forms.Form
 
-        Public Enum Icon
+        Public Shadows Enum Icon
             [Stop]
             Warning
             Question
@@ -49,6 +49,8 @@ Namespace xPlanToolkit.Windows.Form.MessageBox
                 Dim b As New System.Windows.Forms.Button
                 b.Text = r.ToString
                 b.DialogResult = r
+                ' The first button takes the focus, as in a Windows message box.
+                b.TabIndex = Array.IndexOf(results, r)
                 m_Buttons.Controls.Add(b)
             Next
             Me.AcceptButton = CType(m_Buttons.Controls(m_Buttons.Controls.Count - 1), System.Windows.Forms.IButtonControl)
