@@ -20,8 +20,8 @@ Public Module Archives
     Public Function CheckArchive() As Boolean
         Try
             If Not Directory.Exists(ArchivePath) Then
-                Dim dir As DirectoryInfo = New DirectoryInfo(System.IO.Path.Combine(SettingArchive.ServerPath, ArchiveFolder))
-                dir.CreateSubdirectory(ArchiveFolder)
+                Dim dir As DirectoryInfo = New DirectoryInfo(ArchivePath)
+                dir.Create()
             End If
 
             ' An empty current archive counts as missing. So does any exception, through the Catch

@@ -38,7 +38,8 @@ Public Module Security_Entity
 
         Try
             For Each CurrentEntity In Setup.Common.Library.Librarys
-                If Split(CurrentEntity.Name, "\")(Split(CurrentEntity.Name, "\").Length - 1) = EntityName Then
+                ' Registry key names ignore case (Mono's registry gives them in lower case).
+                If String.Compare(Split(CurrentEntity.Name, "\")(Split(CurrentEntity.Name, "\").Length - 1), EntityName, True) = 0 Then
                     ReturnValue = CurrentEntity.GetValue("Description")
                     Exit For
                 End If
