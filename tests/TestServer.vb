@@ -12,11 +12,11 @@ Public Module TestServer
         If Ready Then Return
         Ready = True
         MakeServer(Folder)
-        Dim existed As Boolean = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\x-PLAN\WelleVel") IsNot Nothing
+        Dim before As Object = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\x-PLAN\WelleVel", "ServerPath", Nothing)
         Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\x-PLAN\WelleVel")
         key.SetValue("ServerPath", Folder)
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
-                                                            If existed Then key.DeleteValue("ServerPath", False) Else Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\x-PLAN\WelleVel", False)
+                                                            If before Is Nothing Then Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\x-PLAN", False) Else key.SetValue("ServerPath", before)
                                                             Try
                                                                 IO.Directory.Delete(Folder, True)
                                                             Catch
