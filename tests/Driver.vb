@@ -1,14 +1,15 @@
 Imports System.Windows.Forms
 
 ''' <summary>
-''' Acts on the windows that the code under test opens, like a user would, one step per window in
-''' the order given; a window that never comes makes Finish fail, and after 15 seconds without a
-''' step every open window is closed so that no modal loop hangs the run.
+''' Acts on the windows that the code under test opens, like a user would: each step waits until
+''' its window is the topmost one, then acts on it. A window that never comes makes Finish fail,
+''' and after 15 seconds without a step every open window is closed, so no modal loop hangs the run.
 ''' </summary>
 Public Class Driver
-    Private ReadOnly Steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private ReadOnly Steps As New Queue(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
     Private WithEvents Ticker As New Timer With {.Interval = 50}
     Private LastStep As Date = Now
+    Private Pending As Boolean = False
     Private TimedOut As Boolean = False
     Private Failure As Exception
     Public ReadOnly Seen As New List(Of String)
@@ -18,11 +19,15 @@ Public Class Driver
     End Sub
 
     Public Function [Then](Of T As Form)(ByVal action As Action(Of T)) As Driver
-        Steps.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) action(CType(f, T))))
+        Return [Then](Function(f) TypeOf f Is T, Sub(f) action(CType(f, T)))
+    End Function
+
+    Public Function [Then](ByVal match As Func(Of Form, Boolean), ByVal action As Action(Of Form)) As Driver
+        Steps.Enqueue(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(match, action))
         Return Me
     End Function
 
-    ''' <summary>Presses the button of the message box that gives this result.</summary>
+    ''' <summary>Presses the button of the toolkit's message box that gives this result.</summary>
     Public Function Answer(ByVal result As DialogResult) As Driver
         Return [Then](Of xPlanToolkit.Windows.Form.MessageBox.Dialog)(Sub(d)
                                                                          Seen.Add(d.Text & ": " & String.Join(" ", d.Controls.OfType(Of Label).Select(Function(l) l.Text)))
@@ -30,12 +35,40 @@ Public Class Driver
                                                                      End Sub)
     End Function
 
+    ''' <summary>Closes Windows Forms' own message box, noting its text.</summary>
+    Public Function CloseMessageBox() As Driver
+        Return [Then](Function(f) f.GetType().Name = "MessageBoxForm", Sub(f)
+                                                                           Seen.Add(f.Text)
+                                                                           f.Close()
+                                                                       End Sub)
+    End Function
+
+    ''' <summary>Types into the first text field of a window (a file dialog, an input box) and confirms it.</summary>
+    Public Function Type(ByVal text As String) As Driver
+        Return [Then](Function(f) f.GetType().Namespace = "System.Windows.Forms" OrElse f.GetType().Namespace.StartsWith("Microsoft.VisualBasic"), Sub(f)
+                                                                                                                                                  Seen.Add(f.Text)
+                                                                                                                                                  Dim box As Control = Find(Of ComboBox)(f)
+                                                                                                                                                  If box Is Nothing Then box = Find(Of TextBox)(f)
+                                                                                                                                                  box.Text = text
+                                                                                                                                                  f.AcceptButton.PerformClick()
+                                                                                                                                              End Sub)
+    End Function
+
+    Public Shared Function Find(Of T As Control)(ByVal parent As Control) As T
+        For Each c As Control In parent.Controls
+            If TypeOf c Is T AndAlso c.Visible Then Return CType(c, T)
+            Dim inner As T = Find(Of T)(c)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
     ''' <summary>A part of a window that its designer keeps Friend, such as a grid or a button.</summary>
     Public Shared Function Part(Of T)(ByVal owner As Object, ByVal name As String) As T
         Return CType(owner.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(owner), T)
     End Function
 
-    ''' <summary>A key pressed on the window, as its KeyPreview sees it.</summary>
+    ''' <summary>A key pressed on a control, as its KeyDown handlers (and a form's KeyPreview) see it.</summary>
     Public Shared Sub PressKey(ByVal target As Control, ByVal key As Keys)
         target.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {New KeyEventArgs(key)})
     End Sub
@@ -49,25 +82,23 @@ Public Class Driver
     End Sub
 
     Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
-        If Steps.Count = 0 Then Return
-        For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
-            Dim f As Form = Application.OpenForms(i)
-            If f.Visible AndAlso Steps.Peek().Key.IsInstanceOfType(f) Then
-                Dim s = Steps.Dequeue()
-                LastStep = Now
-                ' Run after this tick returns: a step that opens a modal window lets the next ticks come.
-                f.BeginInvoke(New MethodInvoker(Sub()
-                                                    Try
-                                                        s.Value.Invoke(f)
-                                                    Catch ex As Exception
-                                                        Failure = ex
-                                                        CloseAll()
-                                                    End Try
-                                                End Sub))
-                Return
-            End If
-        Next
-        If (Now - LastStep).TotalSeconds > 15 Then
+        If Steps.Count = 0 OrElse Pending Then Return
+        Dim top As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible)
+        If top IsNot Nothing AndAlso Steps.Peek().Key(top) Then
+            Dim s = Steps.Dequeue()
+            LastStep = Now
+            Pending = True
+            ' Run after this tick returns: a step that opens a modal window lets the next ticks come.
+            top.BeginInvoke(New MethodInvoker(Sub()
+                                                  Pending = False
+                                                  Try
+                                                      s.Value.Invoke(top)
+                                                  Catch ex As Exception
+                                                      Failure = ex
+                                                      CloseAll()
+                                                  End Try
+                                              End Sub))
+        ElseIf (Now - LastStep).TotalSeconds > 15 Then
             TimedOut = True
             CloseAll()
         End If
@@ -82,7 +113,7 @@ Public Class Driver
 
     ''' <summary>Pumps messages until every step has run.</summary>
     Public Sub Finish()
-        While Steps.Count > 0 AndAlso Not TimedOut
+        While (Steps.Count > 0 OrElse Pending) AndAlso Not TimedOut
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         End While
