@@ -38,8 +38,10 @@ Namespace xPlanToolkit.Windows.Twain
         Public Sub Acquire()
             [Select](String.Empty)
             m_Pending = True
+            ' Any message will do; a repaint makes one. The window may have a new handle by now.
             Dim c As Control = Control.FromHandle(m_Handle)
-            If c IsNot Nothing Then c.Invalidate()
+            If c Is Nothing AndAlso Application.OpenForms.Count > 0 Then c = Application.OpenForms(0)
+            If c IsNot Nothing Then c.Invalidate(True)
         End Sub
 
         Public Function PassMessage(ByRef m As Message) As TwainCommand

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 ''' <summary>
 ''' Acts on the windows that the code under test opens, like a user would: each step waits until
 ''' its window is the topmost one, then acts on it. A window that never comes makes Finish fail,
-''' and after 15 seconds without a step every open window is closed, so no modal loop hangs the run.
+''' and after 15 seconds without a step (or with a window that no step expects) the windows it did not find open are closed, so no modal loop hangs the run.
 ''' </summary>
 Public Class Driver
     Private ReadOnly Steps As New Queue(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
@@ -14,7 +14,13 @@ Public Class Driver
     Private Failure As Exception
     Public ReadOnly Seen As New List(Of String)
 
+    Private ReadOnly Before As New List(Of Form)
+    Private LastActed, LastTop As Form
+    Private TopSince As Date = Now
+    Private OtherSince As Boolean = True
+
     Public Sub New()
+        Before.AddRange(Application.OpenForms.Cast(Of Form))
         Ticker.Start()
     End Sub
 
@@ -47,17 +53,17 @@ Public Class Driver
     Public Function Type(ByVal text As String) As Driver
         Return [Then](Function(f) f.GetType().Namespace = "System.Windows.Forms" OrElse f.GetType().Namespace.StartsWith("Microsoft.VisualBasic"), Sub(f)
                                                                                                                                                   Seen.Add(f.Text)
-                                                                                                                                                  Dim box As Control = Find(Of ComboBox)(f)
+                                                                                                                                                  Dim box As Control = Find(Of ComboBox)(f, Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)
                                                                                                                                                   If box Is Nothing Then box = Find(Of TextBox)(f)
                                                                                                                                                   box.Text = text
                                                                                                                                                   f.AcceptButton.PerformClick()
                                                                                                                                               End Sub)
     End Function
 
-    Public Shared Function Find(Of T As Control)(ByVal parent As Control) As T
+    Public Shared Function Find(Of T As Control)(ByVal parent As Control, Optional ByVal match As Func(Of T, Boolean) = Nothing) As T
         For Each c As Control In parent.Controls
-            If TypeOf c Is T AndAlso c.Visible Then Return CType(c, T)
-            Dim inner As T = Find(Of T)(c)
+            If TypeOf c Is T AndAlso c.Visible AndAlso (match Is Nothing OrElse match(CType(c, T))) Then Return CType(c, T)
+            Dim inner As T = Find(c, match)
             If inner IsNot Nothing Then Return inner
         Next
         Return Nothing
@@ -82,10 +88,19 @@ Public Class Driver
     End Sub
 
     Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
-        If Steps.Count = 0 OrElse Pending Then Return
+        If Pending Then Return
         Dim top As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible)
-        If top IsNot Nothing AndAlso Steps.Peek().Key(top) Then
+        If top IsNot LastActed Then OtherSince = True
+        If top IsNot LastTop Then LastTop = top : TopSince = Now
+        ' The window of the last step may still be closing: the next step waits for the next window.
+        ' A new window gets a moment to settle before it is used.
+        Dim ready As Boolean = top IsNot Nothing AndAlso (top IsNot LastActed OrElse OtherSince) AndAlso (Now - TopSince).TotalMilliseconds > 300
+        If Steps.Count = 0 AndAlso (top Is Nothing OrElse Before.Contains(top)) Then
+            LastStep = Now
+        ElseIf Steps.Count > 0 AndAlso ready AndAlso Steps.Peek().Key(top) Then
             Dim s = Steps.Dequeue()
+            LastActed = top
+            OtherSince = False
             LastStep = Now
             Pending = True
             ' Run after this tick returns: a step that opens a modal window lets the next ticks come.
@@ -107,7 +122,7 @@ Public Class Driver
     Private Sub CloseAll()
         Steps.Clear()
         For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
-            Application.OpenForms(i).Dispose()
+            If Not Before.Contains(Application.OpenForms(i)) Then Application.OpenForms(i).Dispose()
         Next
     End Sub
 

@@ -313,6 +313,9 @@ Public Class DocumentFileGrid
                             row.FileName = mDocumentName & ".bmp"
                             row.FileExtension = ".bmp"
                             row.FileDescription = mDocumentDescrizione
+                            ' Mono's grid cannot paint a bound row without an icon while the next
+                            ' page is asked for; Grid_Fill puts the file-type icon in after the last page.
+                            row.Icon = Datamem
                             '................
 
                             m_DocumentFile.Rows.Add(row)

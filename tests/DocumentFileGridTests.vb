@@ -1,0 +1,93 @@
+Imports System.Windows.Forms
+
+Public Class DocumentFileGridTests
+    Implements IDisposable
+
+    Private ReadOnly Host As New Form
+    Private ReadOnly Grid As New Controls.DocumentFileGrid
+    Private ReadOnly Folder As String = IO.Path.Combine(TestServer.Folder, "Documenti")
+    Private ReadOnly Events As New List(Of String)
+
+    Public Sub New()
+        TestServer.Ensure()
+        TestServer.LogInAdmin()
+        IO.Directory.CreateDirectory(Folder)
+        Host.Controls.Add(Grid)
+        Host.Show()
+        Grid.DocumentFile = New Data.Common.Entity_DocumentFileDataTable
+        AddHandler Grid.AddNewDocumentFile, Sub(body, name, ext, description) Events.Add("add " & name & " " & ext & " " & description & " " & body.Length)
+        AddHandler Grid.ModifyDocumentFile, Sub(id, body, name, ext, description) Events.Add("modify " & name & " " & description & " " & body.Length)
+        AddHandler Grid.DeleteDocumentFile, Sub(id) Events.Add("delete")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Host.Dispose()
+    End Sub
+
+    Private Sub Press(ByVal button As String, ByVal d As Driver)
+        Driver.Part(Of ToolStripItem)(Grid, button).PerformClick()
+        d.Finish()
+    End Sub
+
+    Private Function Row() As Data.Common.Entity_DocumentFileRow
+        Return Grid.DocumentFile.Cast(Of Data.Common.Entity_DocumentFileRow).Single()
+    End Function
+
+    <Fact>
+    Public Sub FilesAreAddedModifiedExportedOpenedAndDeleted()
+        Dim contract As String = IO.Path.Combine(Folder, "contratto.txt")
+        IO.File.WriteAllText(contract, "uno")
+        Press("btnNew", New Driver().Type(contract).Type("Contratto"))
+        Assert.Equal({"contratto.txt", ".txt", "Contratto"}, {Row().FileName, Row().FileExtension, Row().FileDescription})
+        Assert.Equal("uno", Text.Encoding.UTF8.GetString(Row().FileBody))
+        Assert.Equal(Drawing.Imaging.ImageFormat.Png.Guid, Drawing.Image.FromStream(New IO.MemoryStream(Row().Icon)).RawFormat.Guid)
+
+        Dim signed As String = IO.Path.Combine(Folder, "firmato.txt")
+        IO.File.WriteAllText(signed, "due!")
+        Press("btnModify", New Driver().Type(signed).Type("Firmato"))
+        Assert.Equal({"firmato.txt", "Firmato"}, {Row().FileName, Row().FileDescription})
+
+        Dim exported As String = IO.Path.Combine(Folder, "esportato.txt")
+        Dim d As Driver = New Driver().Type(exported).Answer(DialogResult.No)
+        Press("btnExport", d)
+        Assert.Equal("uno", IO.File.ReadAllText(exported))
+        Assert.Contains("Esportazione effettuata con successo.", d.Seen.Last())
+
+        ' Mono starts no viewer for a document (it has no file associations): the file is
+        ' written to the temporary folder and the failure to start a viewer is shown.
+        Dim temp As String = IO.Path.Combine(IO.Path.GetTempPath(), "firmato.txt")
+        IO.File.Delete(temp)
+        Press("btnOpen", New Driver().Answer(DialogResult.OK))
+        Assert.Equal("uno", IO.File.ReadAllText(temp))
+
+        Press("btnDelete", New Driver())
+        Assert.Equal(0, Grid.DocumentFile.Rows.Count)
+        Assert.Equal({"add contratto.txt .txt Contratto 3", "modify firmato.txt Firmato 4", "delete"}, Events.ToArray())
+
+        d = New Driver().Answer(DialogResult.OK)
+        Press("btnModify", d)
+        Assert.Contains("Nessuna riga selezionata", d.Seen.Single())
+    End Sub
+
+    <Fact>
+    Public Sub ScanAddsOneRowPerPage()
+        Dim pages As String = IO.Path.Combine(Folder, "scanner")
+        IO.Directory.CreateDirectory(pages)
+        For Each name As String In {"1.png", "2.png"}
+            Using b As New Drawing.Bitmap(8, 8)
+                b.Save(IO.Path.Combine(pages, name), Drawing.Imaging.ImageFormat.Png)
+            End Using
+        Next
+        Environment.SetEnvironmentVariable("XPLAN_TWAIN_FOLDER", pages)
+        Try
+            Press("btnTwainSelect", New Driver())
+            Press("btnTwainAcquire", New Driver().Type("Pagina1").Type("Prima").Type("Pagina2").Type("Seconda"))
+        Finally
+            Environment.SetEnvironmentVariable("XPLAN_TWAIN_FOLDER", Nothing)
+        End Try
+        Assert.Equal({"Pagina1.bmp Prima", "Pagina2.bmp Seconda"}, Grid.DocumentFile.Cast(Of Data.Common.Entity_DocumentFileRow).Select(Function(r) r.FileName & " " & r.FileDescription).ToArray())
+        Assert.Equal(8, Drawing.Image.FromStream(New IO.MemoryStream(Grid.DocumentFile(0).FileBody)).Width)
+        Assert.True(Host.Enabled)
+        Assert.Equal(2, Events.Count)
+    End Sub
+End Class
