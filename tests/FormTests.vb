@@ -90,10 +90,7 @@ Public Class FormTests
 
     <Fact>
     Public Sub BankListPicksABankAndHidesWritesWithoutPermission()
-        Dim dt As New Data.Common.Common_WelleVel_BankDataTable
-        dt.AddCommon_WelleVel_BankRow("AAA Banca Scelta", "", "", "", "", "", "", "", "", "", "", 0)
-        Common_WelleVel_Bank.AddNew(dt)
-        Dim id As Long = Banks().Single(Function(b) b.NameComplete = "AAA Banca Scelta").Id
+        Dim id As Long = TestServer.NewBank("AAA Banca Scelta")
 
         Dim pick As New frmWelleVel_Bank With {.DoubleClickModify = False}
         Dim d As Driver = New Driver().Then(Of frmWelleVel_Bank)(Sub(f) Driver.PressKey(Driver.Part(Of DataGridView)(f, "DGW"), Keys.Space))
@@ -127,11 +124,8 @@ Public Class FormTests
 
     <Fact>
     Public Sub BankComboListsAndPicksBanks()
-        Dim dt As New Data.Common.Common_WelleVel_BankDataTable
-        dt.AddCommon_WelleVel_BankRow("Banca Combo Uno", "", "", "", "", "", "", "", "", "", "", 0)
-        dt.AddCommon_WelleVel_BankRow("Banca Combo Due", "", "", "", "", "", "", "", "", "", "", 0)
-        Common_WelleVel_Bank.AddNew(dt)
-        Dim two As Long = Banks().Single(Function(b) b.NameComplete = "Banca Combo Due").Id
+        TestServer.NewBank("Banca Combo Uno")
+        Dim two As Long = TestServer.NewBank("Banca Combo Due")
 
         Dim combo As New Controls.ComboCommonBank
         Dim host As New Form

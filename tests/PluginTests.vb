@@ -117,18 +117,11 @@ Public Class PluginTests
         Assistant.Add_Notify("Backup eseguito")
         Assert.Equal("Backup eseguito", a.Notifications.Items(0))
     End Sub
-    Private Function NewBank(ByVal name As String) As Long
-        Dim dt As New Data.Common.Common_WelleVel_BankDataTable
-        dt.AddCommon_WelleVel_BankRow(name, "", "", "", "", "", "", "", "", "", "", 0)
-        Common_WelleVel_Bank.AddNew(dt)
-        Return Common_WelleVel_Bank.GetList().Cast(Of Data.Common.Common_WelleVel_BankRow).First(Function(r) r.NameComplete = name).Id
-    End Function
-
     <Fact>
     Public Sub DeletingAUsedBankAsksThroughTheRelationshipWindow()
         ModuleA.Relations = 1
         Assert.Equal(2, RelationShip.Check("ElsaVan", -1, 1).Rows.Count)
-        Dim id As Long = NewBank("Banca Usata")
+        Dim id As Long = TestServer.NewBank("Banca Usata")
 
         Dim rows As Integer = 0
         Dim d As New Driver

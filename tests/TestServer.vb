@@ -49,6 +49,14 @@ Public Module TestServer
         Return m_AdminId
     End Function
 
+    ' A bank with only its name, added through the rules; gives its Id.
+    Public Function NewBank(ByVal name As String) As Long
+        Dim dt As New Data.Common.Common_WelleVel_BankDataTable
+        dt.AddCommon_WelleVel_BankRow(name, "", "", "", "", "", "", "", "", "", "", 0)
+        Rules.Common.Common_WelleVel_Bank.AddNew(dt)
+        Return Rules.Common.Common_WelleVel_Bank.GetList().Cast(Of Data.Common.Common_WelleVel_BankRow).First(Function(r) r.NameComplete = name).Id
+    End Function
+
     ' Write permission for Admin on one more entity, as the user administration gives it.
     Public Sub Grant(ByVal entityName As String)
         Dim p As New Data.Security.Security_UserPermitionDataTable
