@@ -78,6 +78,10 @@ Public Class DocumentFileGridTests
                 b.Save(IO.Path.Combine(pages, name), Drawing.Imaging.ImageFormat.Png)
             End Using
         Next
+        Dim d As Driver = New Driver().Answer(DialogResult.OK)
+        Press("btnTwainAcquire", d)
+        Assert.Contains("Nessuno scanner disponibile.", d.Seen.Single())
+        Assert.True(Host.Enabled)
         Environment.SetEnvironmentVariable("XPLAN_TWAIN_FOLDER", pages)
         Try
             Press("btnTwainSelect", New Driver())

@@ -28,6 +28,12 @@ Public Class FormTests
         Dim list As New frmWelleVel_Bank
         Dim d As New Driver
         d.Then(Of frmWelleVel_Bank)(Sub(f) Driver.PressKey(f, Keys.F3))
+        d.Then(Of frmWelleVel_Bank_Single)(Sub(f) Driver.PressKey(f, Keys.Escape))
+        d.Answer(DialogResult.No)
+        d.Then(Of frmWelleVel_Bank)(Sub(f)
+                                        Assert.True(f.Enabled)
+                                        Driver.PressKey(f, Keys.F3)
+                                    End Sub)
         d.Then(Of frmWelleVel_Bank_Single)(Sub(f)
                                                Fill(f, "Banca Form")
                                                Driver.Part(Of ToolStripItem)(f, "btnSave").PerformClick()
@@ -61,7 +67,7 @@ Public Class FormTests
         Assert.Equal(before + 1, listed)
         Assert.Equal("Banca Form", shownName)
         Assert.Equal(before, Banks().Length)
-        Assert.True(list.IsDisposed)
+        Assert.False(list.Visible)
     End Sub
 
     <Fact>
@@ -139,12 +145,17 @@ Public Class FormTests
         Assert.Equal("Banca Combo Due", combo.SelectedName)
         Assert.True(changes >= 2)
 
-        Dim d As Driver = New Driver().Then(Of frmWelleVel_Bank)(Sub(f)
+        Dim link As LinkLabel = Driver.Part(Of LinkLabel)(combo, "btn")
+        Dim d As Driver = New Driver().Then(Of frmWelleVel_Bank)(Sub(f) Driver.PressKey(f, Keys.Escape))
+        link.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        d.Finish()
+        Assert.True(host.Enabled)
+
+        d = New Driver().Then(Of frmWelleVel_Bank)(Sub(f)
                                                             Dim grid As DataGridView = Driver.Part(Of DataGridView)(f, "DGW")
                                                             grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(2).Value) = "Banca Combo Due").Selected = True
                                                             Driver.PressKey(grid, Keys.Space)
                                                         End Sub)
-        Dim link As LinkLabel = Driver.Part(Of LinkLabel)(combo, "btn")
         link.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
         d.Finish()
         Assert.Equal(two, CLng(combo.SelectedValue))

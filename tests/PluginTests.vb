@@ -124,6 +124,8 @@ Public Class PluginTests
         Dim id As Long = TestServer.NewBank("Banca Usata")
 
         Dim rows As Integer = 0
+        Dim host As New Form
+        host.Show()
         Dim d As New Driver
         d.Then(Of Forms.frmRelationShip)(Sub(f)
                                              rows = Driver.Part(Of DataGridView)(f, "DGW").RowCount
@@ -131,6 +133,8 @@ Public Class PluginTests
                                          End Sub)
         Common_WelleVel_Bank.Delete(CInt(id))
         d.Finish()
+        Assert.True(host.Enabled)
+        host.Close()
         Assert.Equal(2, rows)
         Assert.Equal(1, Common_WelleVel_Bank.GetSingle(id).Rows.Count)
 

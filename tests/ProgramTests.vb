@@ -23,7 +23,7 @@ Public Class ProgramTests
         Dim d As New Driver
         d.Then(Of Forms.Options.Bank.frmWelleVel_Bank)(Sub(f)
                                                            entryWritten = (LogActions().Last() = 0)
-                                                           f.Close()
+                                                           Driver.PressKey(f, System.Windows.Forms.Keys.Escape)
                                                        End Sub)
         Assert.Equal(0, Program.Main({"Admin", "admin"}))
         d.Finish()

@@ -250,6 +250,7 @@ Public Class DocumentFileGrid
             m_TW.Acquire()
         Catch ex As System.Exception
             Call xPlanToolkit.Windows.Form.MessageBox.Dialog.Show(ex)
+            EndingScan()
         End Try
     End Sub
 

@@ -66,8 +66,8 @@ Public Class frmRelationShip
     Private Sub frm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         If (e.KeyCode = Keys.Escape) Then
-            ' Closes by disposing, without setting DialogResult.
-            Me.Dispose()
+            ' Closes the dialog; ShowDialog answers Cancel.
+            Me.Close()
         End If
 
     End Sub

@@ -49,7 +49,7 @@ Public Class frmWelleVel_Bank
         ' These keys reach the form because KeyPreview is set to True in the designer.
         Select Case e.KeyCode
             Case Keys.Escape
-                Dispose()
+                Close()
             Case Keys.F5
                 Grid_Fill()
             Case Keys.F2

@@ -49,7 +49,7 @@ Public Class frmWelleVel_Bank_Single
                 ' Goes through the save handler, so the user is asked "Sei sicuro?" a second time.
                 Case DialogResult.Yes : btnSave_Click(btnSave, EventArgs.Empty)
                 ' Closes without saving. Cancel keeps the form open.
-                Case DialogResult.No : Me.Dispose()
+                Case DialogResult.No : Me.Close()
                 Case Else
             End Select
         End If
