@@ -165,6 +165,8 @@ Namespace xPlanToolkit.Windows.ControlUtility
                     Return
                 End If
             Next
+            ' Mono takes a data-bound combo to its first item on the first -1, and to none on the second.
+            combo.SelectedIndex = -1
             combo.SelectedIndex = -1
         End Sub
     End Class

@@ -86,7 +86,7 @@ Namespace xPlanToolkit.Windows.Form
                     t.Multiline = Multiline
                     t.ScrollBars = ScrollBars
                     t.MaxLength = MaxLenght
-                    t.TextAlign = If(m_Format = Kind.Text, TextAlign, HorizontalAlignment.Right)
+                    t.TextAlign = If(m_Format = Kind.Text OrElse m_Format = Kind.Equal, TextAlign, HorizontalAlignment.Right)
                     AddHandler t.TextChanged, AddressOf Editor_Changed
                     AddHandler t.Leave, AddressOf Number_Leave
                     m_Editor = t

@@ -98,12 +98,16 @@ Public Class ControlsTests
         editors(0).Value = "Verde"
         Assert.Equal({"Verde", CStr(Grande), "True"}, grid.Features.Rows.Cast(Of Data.Common.Feature_Entity_DefaultRow).Take(3).Select(Function(r) r.FeatureValue).ToArray())
 
-        Dim checked As New Controls.ControlFeatureGrid With {.ItemChecked = True}
-        Host.Controls.Add(checked)
-        checked.Features = table
-        cells = Driver.Part(Of TableLayoutPanel)(checked, "ControlTable")
+        ' The next record's table, then the checked mode, rebuild the same grid.
+        Dim second As New Data.Common.Feature_Entity_DefaultDataTable
+        second.AddFeature_Entity_DefaultRow(Colore, "Auto", 1, "Blu", "Colore", "")
+        grid.Features = second
+        Assert.Equal("Blu", grid.Features(0).FeatureValue)
+
+        grid.ItemChecked = True
+        grid.Features = table
         CType(cells.GetControlFromPosition(0, 1), CheckBox).Checked = True
-        Assert.Equal({"", CStr(Grande), "", ""}, checked.Features.Rows.Cast(Of Data.Common.Feature_Entity_DefaultRow).Select(Function(r) r.FeatureValue).ToArray())
+        Assert.Equal({"", CStr(Grande), "", ""}, grid.Features.Rows.Cast(Of Data.Common.Feature_Entity_DefaultRow).Select(Function(r) r.FeatureValue).ToArray())
     End Sub
 
     Private Class EditorService

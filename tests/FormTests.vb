@@ -141,6 +141,8 @@ Public Class FormTests
         AddHandler combo.SelectedIndexChanged, Sub(e) changes += 1
         combo.SelectedName = "Banca Combo Uno"
         Assert.Equal("Banca Combo Uno", combo.SelectedName)
+        combo.SelectedValue = 999999
+        Assert.Equal(String.Empty, combo.SelectedName)
         combo.SelectedValue = two
         Assert.Equal("Banca Combo Due", combo.SelectedName)
         Assert.True(changes >= 2)

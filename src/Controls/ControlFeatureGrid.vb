@@ -66,6 +66,9 @@ Public Class ControlFeatureGrid
 
                 Dim label_feature As Label
 
+                ' The editors and rows of the previous table or mode make way for the new ones.
+                Me.ControlTable.Controls.Clear()
+                Me.ControlTable.RowStyles.Clear()
                 Me.ControlTable.RowCount = m_Features.Rows.Count
                 For Each featurerow As Data.Common.Feature_Entity_DefaultRow In m_Features.Rows
                     If m_ItemChecked Then

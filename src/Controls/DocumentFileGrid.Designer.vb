@@ -202,7 +202,7 @@ Partial Class DocumentFileGrid
         'OFD
         '
         Me.OFD.FileName = "*.*"
-        Me.OFD.Filter = "*.*|Tutti i file"
+        Me.OFD.Filter = "Tutti i file|*.*"
         Me.OFD.Title = "Seleziona il file:"
         '
         'DataGridViewImageColumn1

@@ -213,7 +213,7 @@ Public Class DocumentFileGrid
                 With SFD
                     .Title = "Esporta file: " & currentrow(0)(m_DocumentFile.FileNameColumn)
                     .FileName = currentrow(0)(m_DocumentFile.FileNameColumn)
-                    .Filter = "*" & currentrow(0)(m_DocumentFile.FileExtensionColumn) & "|File " & currentrow(0)(m_DocumentFile.FileExtensionColumn)
+                    .Filter = "File " & currentrow(0)(m_DocumentFile.FileExtensionColumn) & "|*" & currentrow(0)(m_DocumentFile.FileExtensionColumn)
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then
                         Dim mByte As Byte() = currentrow(0)(m_DocumentFile.FileBodyColumn)
                         xPlanToolkit.IO.Stream.BytesToFile(mByte, .FileName, System.IO.FileMode.Create)
