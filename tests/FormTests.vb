@@ -148,8 +148,9 @@ Public Class FormTests
         Assert.True(changes >= 2)
 
         Dim link As LinkLabel = Driver.Part(Of LinkLabel)(combo, "btn")
+        Dim openList As Action = Sub() link.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
         Dim d As Driver = New Driver().Then(Of frmWelleVel_Bank)(Sub(f) Driver.PressKey(f, Keys.Escape))
-        link.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        openList()
         d.Finish()
         Assert.True(host.Enabled)
 
@@ -158,7 +159,7 @@ Public Class FormTests
                                                             grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(2).Value) = "Banca Combo Due").Selected = True
                                                             Driver.PressKey(grid, Keys.Space)
                                                         End Sub)
-        link.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        openList()
         d.Finish()
         Assert.Equal(two, CLng(combo.SelectedValue))
         host.Close()
