@@ -25,10 +25,7 @@ Public Class BankTests
 
     <Fact>
     Public Sub CityCodesAreListedByName()
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(TestServer.Folder, "Common", "Setting.mdb"))
-            c.Open()
-            Call New Mono.Data.Sqlite.SqliteCommand("INSERT INTO CityCode VALUES ('H501','Roma','RM'), ('F205','Milano','MI')", c).ExecuteNonQuery()
-        End Using
+        TestServer.Sql("INSERT INTO CityCode VALUES ('H501','Roma','RM'), ('F205','Milano','MI')")
         Dim codes = Utility.GetCodCity()
         Assert.Equal({"Milano", "Roma"}, codes.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Name"))).ToArray())
     End Sub

@@ -56,10 +56,26 @@ Public Class ServerFolderTests
         Assert.Single(IO.Directory.GetDirectories(IO.Path.Combine(elsewhere, "Backuppata")))
         BackUp.Check(elsewhere, BackUp.FrequencyType.OnStart)
         Assert.Equal(2, IO.Directory.GetDirectories(IO.Path.Combine(elsewhere, "Backuppata")).Length)
+
+        ' A backup folder that cannot be made is told, not skipped in silence.
+        Dim aFile As String = IO.Path.Combine(TestServer.Folder, "setup.xml")
+        Dim d As Driver = New Driver().Answer(DialogResult.OK)
+        BackUp.Check(IO.Path.Combine(aFile, "BackUp"), BackUp.FrequencyType.Day)
+        d.Finish()
+        Assert.Single(d.Seen)
     End Sub
 
     <Fact>
     Public Sub FirmDetailsAreKeptInSetupXml()
+        ' With the key but no ServerPath value, the current folder is the server folder.
+        Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\x-PLAN\WelleVel")
+        key.DeleteValue("ServerPath")
+        Try
+            Assert.Equal("setup.xml", ElsaVan.Rules.Setup.Common.setupXml)
+        Finally
+            key.SetValue("ServerPath", TestServer.Folder)
+        End Try
+
         Dim item As New Firm.Item
         item.Load()
         item.Name = "Rossi Srl"
@@ -83,7 +99,10 @@ Public Class ServerFolderTests
         Assert.Equal("Torino", again.Office.City)
         Assert.Equal("RM 1", Firm.CCIAA)
         Assert.Equal(IO.Path.Combine(TestServer.Folder, "Logo", "logo.png"), Firm.LogoPath)
+        Dim d As Driver = New Driver().Answer(DialogResult.OK)
         Assert.Equal(0, Firm.GetDT().Rows.Count)
+        d.Finish()
+        Assert.Contains("logo.png", d.Seen.Single())
 
         Dim source As String = IO.Path.Combine(TestServer.Folder, "logo.png")
         Using b As New Drawing.Bitmap(4, 4)

@@ -23,8 +23,8 @@ Public Class SettingTests
         Assert.Equal("Colore", row.Description)
         Assert.Equal("Testo", row.Type)
 
-        Feature.Modify("Colore esterno", Kind.Text, id)
-        Assert.Equal("Colore esterno", Feature.GetSingle(id)(0).Description)
+        Feature.Modify("Colore esterno", Kind.Integer, id)
+        Assert.Equal({"Colore esterno", "Intero"}, {Feature.GetSingle(id)(0).Description, Feature.GetSingle(id)(0).Type})
         Assert.Contains(Feature.GetList().Rows.Cast(Of Data.Setting.FeatureRow), Function(r) r.Id = id)
 
         Feature.Delete(CInt(id))
@@ -82,6 +82,14 @@ Public Class SettingTests
         Assert.Contains(Quick_Bar.GetList().Rows.Cast(Of Data.Setting.Quick_BarRow), Function(r) r.Description = "Gestione banche")
         Quick_Bar.Delete("Banche")
         Assert.False(Quick_Bar.IsPresent("Banche"))
+
+        ' A failing query reaches the caller as it is.
+        TestServer.Sql("ALTER TABLE Quick_Bar RENAME TO Quick_Bar_Old")
+        Try
+            Assert.Contains("Quick_Bar", Assert.ThrowsAny(Of Exception)(Sub() Quick_Bar.IsPresent("Banche")).Message)
+        Finally
+            TestServer.Sql("ALTER TABLE Quick_Bar_Old RENAME TO Quick_Bar")
+        End Try
     End Sub
 
     <Fact>

@@ -41,6 +41,14 @@ Public Module TestServer
         End Using
     End Sub
 
+    ' One statement run straight on the settings database, outside the rules.
+    Public Sub Sql(ByVal text As String)
+        Using c As New SqliteConnection("Data Source=" & IO.Path.Combine(Folder, "Common", "Setting.mdb"))
+            c.Open()
+            Call New SqliteCommand(text, c).ExecuteNonQuery()
+        End Using
+    End Sub
+
     Private m_AdminId As Integer = 0
 
     ' Found once, as the log-in finds it: GetListUsername leaves nobody logged in.

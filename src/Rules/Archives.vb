@@ -76,6 +76,7 @@ Public Module Archives
         '******************
 
         SettingArchive.ArchiveCurrent = name
+        Load = True
     End Function
 
 

@@ -76,7 +76,7 @@ Public Module BackUp
     Public Sub Check(ByVal BackupPath As String, ByVal Frequency As FrequencyType)
         Try
             ' An empty path skips backup entirely, even though CreateBackupPath could handle it. A
-            ' null path throws and is ignored by the Catch.
+            ' null path throws, and the Catch shows the error.
             If BackupPath.Length > 0 Then
                 Dim Destination As DirectoryInfo = CreateBackupPath(BackupPath)
                 Dim diBack As New DirectoryInfo(Destination.FullName)
@@ -118,7 +118,7 @@ Public Module BackUp
                 End Select
             End If
         Catch ex As Exception
-
+            MessageBox.Dialog.Show(ex)
         End Try
     End Sub
 

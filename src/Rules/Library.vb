@@ -45,11 +45,12 @@ Namespace Rules
             Try
                 Dim lst As New List(Of Microsoft.Win32.RegistryKey)
 
-                Dim rk As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\x-PLAN\WelleVel\Library", True)
+                Dim rk As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\x-PLAN\WelleVel\Library")
 
                 For Each key As String In rk.GetSubKeyNames
                     LibrarysRecursive(lst, rk.OpenSubKey(key))
                 Next
+                rk.Close()
 
                 Return lst
             Catch ex As Exception

@@ -46,7 +46,9 @@ Public Module Common_Entity_DocumentFile
                 If hIcon <> IntPtr.Zero Then
                     Dim objIcon As Drawing.Icon = Drawing.Icon.FromHandle(hIcon)
                     Dim ms As New System.IO.MemoryStream
-                    objIcon.ToBitmap.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
+                    Using IconBitmap As Drawing.Bitmap = objIcon.ToBitmap
+                        IconBitmap.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
+                    End Using
 
                     Row.Icon = ms.ToArray()
                     ms.Dispose()

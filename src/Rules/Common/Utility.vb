@@ -19,9 +19,10 @@ Public Module Utility
 
             conn.Transaction.Commit()
         Catch ex As Exception
-            ' On any failure the transaction is rolled back and an empty table is returned.
-            ' Callers cannot tell an error from an empty table.
+            ' On any failure the transaction is rolled back, the error is shown and an empty table
+            ' is returned.
             conn.Transaction.Rollback()
+            MessageBox.Dialog.Show(ex)
 
             ret = New CityCodeDataTable
         Finally

@@ -68,6 +68,8 @@ Namespace Rules.Security
                     End If
 
                 End If
+                cc.Transaction.Commit()
+                cc.Connection.Close()
             End If
             If Not accesso Then
                 'Accesso non consentito.

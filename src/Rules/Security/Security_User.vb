@@ -36,12 +36,18 @@ Public Module Security_User
         Common.UserInfoCurrent.m_isLogged = True
 
         Dim CommandConnection As New DataAccess.CommandConnection(Rules.Setting.SettingArchive.StringConnection)
-        Dim strSELECT As String = "SELECT * FROM " & DT.TableName & " WHERE " & DT.IdColumn.Caption & "=" & Id & " AND " & DT.PwdColumn.Caption & "='" & Replace(pwd, "'", "''") & "'"
-        DT = DataAccess.cmdSelect(DT, strSELECT, CommandConnection)
+        Try
+            Dim strSELECT As String = "SELECT * FROM " & DT.TableName & " WHERE " & DT.IdColumn.Caption & "=" & Id & " AND " & DT.PwdColumn.Caption & "='" & Replace(pwd, "'", "''") & "'"
+            DT = DataAccess.cmdSelect(DT, strSELECT, CommandConnection)
 
-        Common.UserInfoCurrent = Nothing
-
-        CommandConnection.Transaction.Commit()
+            CommandConnection.Transaction.Commit()
+        Catch ex As Exception
+            CommandConnection.Transaction.Rollback()
+            Throw ex
+        Finally
+            Common.UserInfoCurrent = Nothing
+            CommandConnection.Connection.Close()
+        End Try
 
         If DT.Rows.Count > 0 Then
             Dim ui As New UserInfo
@@ -68,12 +74,18 @@ Public Module Security_User
         Common.UserInfoCurrent.m_isLogged = True
 
         Dim CommandConnection As New DataAccess.CommandConnection(Rules.Setting.SettingArchive.StringConnection)
-        Dim strSELECT As String = "SELECT * FROM " & DT.TableName & " WHERE " & DT.IdColumn.Caption & "=" & Id
-        DT = DataAccess.cmdSelect(DT, strSELECT, CommandConnection)
+        Try
+            Dim strSELECT As String = "SELECT * FROM " & DT.TableName & " WHERE " & DT.IdColumn.Caption & "=" & Id
+            DT = DataAccess.cmdSelect(DT, strSELECT, CommandConnection)
 
-        Common.UserInfoCurrent = Nothing
-
-        CommandConnection.Transaction.Commit()
+            CommandConnection.Transaction.Commit()
+        Catch ex As Exception
+            CommandConnection.Transaction.Rollback()
+            Throw ex
+        Finally
+            Common.UserInfoCurrent = Nothing
+            CommandConnection.Connection.Close()
+        End Try
 
         If DT.Rows.Count > 0 Then
             If response = DT.Rows(0)(DT.ResponseColumn) Then
@@ -159,7 +171,7 @@ Public Module Security_User
 
             Return Question
         Catch ex As Exception
-            CommandConnection.Transaction.Rollback()
+            If Not IsNothing(CommandConnection) Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
             Common.UserInfoCurrent = Nothing
@@ -213,6 +225,7 @@ Public Module Security_User
 
     Friend Sub Modify(ByVal DT_M As Security_UserDataTable, ByVal CommandConnection As DataAccess.CommandConnection)
         Common.HavePermission(Common.Entity_Security, Common.PermitionType.Write)
+        Validated(DT_M)
         Dim OpenedConnection As Boolean = False
         Try
             If IsNothing(CommandConnection) Then
@@ -258,7 +271,7 @@ Public Module Security_User
             End If
 
             Dim User As New Security_UserDataTable
-            User = GetSingle(Id)
+            User = GetSingle(Id, CommandConnection)
             If User.Rows(0).Item(User.UsernameColumn).ToString.ToUpper = "ADMIN" Then
                 Throw New Exception("Impossibile eliminare l'amministratore")
             Else

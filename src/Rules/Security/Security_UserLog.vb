@@ -133,9 +133,9 @@ Public Module Security_UserLog
 
 			Dim DT As New Security_UserLogDataTable
 			' The time of day in both dates is dropped: DateFrom 1 Mar 14:30 and DateTo 5 Mar
-			' 09:00 select from 1 Mar 00:00:00 up to, but not including, 5 Mar 23:59:59.
+			' 09:00 select from 1 Mar 00:00:00 up to, but not including, 6 Mar 00:00:00.
 			GetListByIdUser = GetList(" WHERE [" & DT.LogDateColumn.Caption & "]>=" & xPlanToolkit.SQL.QueryFormat.DateTime(New Date(DateFrom.Year, DateFrom.Month, DateFrom.Day, 0, 0, 0)) &
-										" AND [" & DT.LogDateColumn.Caption & "]<" & xPlanToolkit.SQL.QueryFormat.DateTime(New Date(DateTo.Year, DateTo.Month, DateTo.Day, 23, 59, 59)) &
+										" AND [" & DT.LogDateColumn.Caption & "]<" & xPlanToolkit.SQL.QueryFormat.DateTime(New Date(DateTo.Year, DateTo.Month, DateTo.Day, 0, 0, 0).AddDays(1)) &
 										" AND " & DT.IdUserColumn.Caption & " = " & IdUser, CommandConnection)
 
 			If bRoolBack Then CommandConnection.Transaction.Commit()

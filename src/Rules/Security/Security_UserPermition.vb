@@ -67,9 +67,9 @@ Public Module Security_UserPermition
             End If
 
             Dim DT_Security_UserPermition As New Security_UserPermitionDataTable
-            DT_Security_UserPermition = GetSingle(Id)
+            DT_Security_UserPermition = GetSingle(Id, CommandConnection)
 
-            Dim User As Security_UserDataTable = Security_User.GetSingle(CLng(DT_Security_UserPermition.Rows(0)(DT_Security_UserPermition.IdUserColumn)))
+            Dim User As Security_UserDataTable = Security_User.GetSingle(CLng(DT_Security_UserPermition.Rows(0)(DT_Security_UserPermition.IdUserColumn)), CommandConnection)
             If User.Rows(0)(User.UsernameColumn) = "Admin" AndAlso DT_Security_UserPermition.Rows(0)(DT_Security_UserPermition.EntityNameColumn) = Common.Entity_Security Then
                 Throw New Exception("Impossibile eliminare il permesso selezionato all'amministratore")
             Else

@@ -14,9 +14,9 @@ Partial Public Module Feature
             Case xPlanToolkit.Drawing.Format.Common.Value.DateTime
                 Return "Data"
             Case xPlanToolkit.Drawing.Format.Common.Value.Integer
-                Return "Numero"
-            Case xPlanToolkit.Drawing.Format.Common.Value.Number
                 Return "Intero"
+            Case xPlanToolkit.Drawing.Format.Common.Value.Number
+                Return "Numero"
             Case xPlanToolkit.Drawing.Format.Common.Value.List
                 Return "Lista"
             Case xPlanToolkit.Drawing.Format.Common.Value.Text

@@ -84,7 +84,7 @@ Namespace Rules.Setting
                 If RollbackOnError Then CommandConnection.Transaction.Commit()
             Catch ex As Exception
                 If RollbackOnError Then CommandConnection.Transaction.Rollback()
-                IsPresent = String.Empty
+                Throw ex
             Finally
                 If RollbackOnError Then CommandConnection.Connection.Close()
             End Try

@@ -56,17 +56,18 @@ Public Module Common
 
     Public Property CharacterCasing() As Integer
 		Get
+			Dim CC As CommandConnection = Nothing
 			Try
 				Dim DT As New Data.Setting.SettingsDataTable
-                Dim CC As New CommandConnection(SettingArchive.StringConnection)
+                CC = New CommandConnection(SettingArchive.StringConnection)
 
 				' Any failure, including a missing row or a non-numeric value, makes the property
 				' read 0.
 				CharacterCasing = GetSetting("CharacterCasing", CC).Rows(0)(DT.SettingsValueColumn.Caption)
-
-				CC.Connection.Close()
 			Catch ex As Exception
 				CharacterCasing = 0
+			Finally
+				If Not IsNothing(CC) Then CC.Connection.Close()
 			End Try
 		End Get
 		Set(ByVal Value As Integer)
@@ -92,15 +93,15 @@ Public Module SettingArchive
         Get
             ServerPath = String.Empty
 
-            ' When the key is missing ServerPath is empty, and the database path below becomes the
-            ' relative Common\Setting.mdb.
-            Dim Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\x-PLAN\WelleVel", True)
-            If Not IsNothing(Key) Then ServerPath = Key.GetValue("ServerPath")
+            ' When the key or its value is missing ServerPath is empty, and the database path below
+            ' becomes the relative Common\Setting.mdb.
+            Dim Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\x-PLAN\WelleVel")
+            If Not IsNothing(Key) Then ServerPath = Key.GetValue("ServerPath", String.Empty) : Key.Close()
         End Get
         Set(ByVal Value As String)
             Dim Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\x-PLAN\WelleVel", True)
             ' Writes nothing when the key does not exist.
-            If Not IsNothing(Key) Then Key.SetValue("ServerPath", Value)
+            If Not IsNothing(Key) Then Key.SetValue("ServerPath", Value) : Key.Close()
         End Set
     End Property
 

@@ -24,15 +24,15 @@ Namespace Rules.Setup
         Public Property WelleVel_DirectoryPath() As String
             Get
                 WelleVel_DirectoryPath = String.Empty
-                Dim rk As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\x-PLAN\WelleVel", True)
+                Dim rk As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\x-PLAN\WelleVel")
                 ' Empty when the key is absent; an absent value yields Nothing.
-                If Not IsNothing(rk) Then WelleVel_DirectoryPath = rk.GetValue("DirectoryPath")
+                If Not IsNothing(rk) Then WelleVel_DirectoryPath = rk.GetValue("DirectoryPath") : rk.Close()
             End Get
             Set(ByVal value As String)
                 Dim rk As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\x-PLAN\WelleVel", True)
                 ' The key is never created here, so when it is missing the value is silently not
                 ' saved.
-                If Not IsNothing(rk) Then rk.SetValue("DirectoryPath", value)
+                If Not IsNothing(rk) Then rk.SetValue("DirectoryPath", value) : rk.Close()
             End Set
         End Property
 

@@ -11,8 +11,8 @@ Public Module Firm
 
     ''' <summary>
     ''' Builds a one-row table for reports. Any exception, including one from reading the logo,
-    ''' returns an empty table with zero rows instead of a partly filled row, so callers must handle
-    ''' the no-rows case.
+    ''' is shown and returns an empty table with zero rows instead of a partly filled row, so callers
+    ''' must handle the no-rows case.
     ''' </summary>
     Public Function GetDT() As ElsaVan.Data.Common.Setup_FirmDataTable
 
@@ -43,13 +43,16 @@ Public Module Firm
             ' The logo comes from the module's Logo property, not from Item.LogoFileName, so it
             ' follows the file name stored in the setup file at this moment. DirectCast needs the
             ' loaded image to be a Bitmap, otherwise the catch returns the empty table.
-            DR.Logo = xPlanToolkit.Drawing.Image.Dialog.BitmapToBytes(DirectCast(Logo, Bitmap), Imaging.ImageFormat.Png)
+            Using LogoImage As System.Drawing.Image = Logo
+                DR.Logo = xPlanToolkit.Drawing.Image.Dialog.BitmapToBytes(DirectCast(LogoImage, Bitmap), Imaging.ImageFormat.Png)
+            End Using
 
             ' The row is added only after every field, logo included, has been read without error.
             DT.Rows.Add(DR)
 
             Return DT
         Catch ex As Exception
+            xPlanToolkit.Windows.Form.MessageBox.Dialog.Show(ex)
             Return New ElsaVan.Data.Common.Setup_FirmDataTable
         End Try
 
