@@ -96,7 +96,7 @@ Public Class ControlsTests
         Assert.Equal("Grande", editors(1).ListValueSelected)
         Assert.Equal("Errore: tipo non esistente", editors(3).Value)
         editors(0).Value = "Verde"
-        Assert.Equal({"Verde", CStr(Grande), "True"}, grid.Features.Rows.Cast(Of Data.Common.Feature_Entity_DefaultRow).Take(3).Select(Function(r) r.FeatureValue).ToArray())
+        Assert.Equal({"Verde", CStr(Grande), "True", "x"}, grid.Features.Rows.Cast(Of Data.Common.Feature_Entity_DefaultRow).Select(Function(r) r.FeatureValue).ToArray())
 
         ' The next record's table, then the checked mode, rebuild the same grid.
         Dim second As New Data.Common.Feature_Entity_DefaultDataTable

@@ -42,27 +42,30 @@ Public Class DocumentFileGridTests
         Assert.Equal("uno", Text.Encoding.UTF8.GetString(Row().FileBody))
         Assert.Equal(Drawing.Imaging.ImageFormat.Png.Guid, Drawing.Image.FromStream(New IO.MemoryStream(Row().Icon)).RawFormat.Guid)
 
-        Dim signed As String = IO.Path.Combine(Folder, "firmato.txt")
+        ' The new document is open in another program, which lets others read it.
+        Dim signed As String = IO.Path.Combine(Folder, "firmato.csv")
         IO.File.WriteAllText(signed, "due!")
-        Press("btnModify", New Driver().Type(signed).Type("Firmato"))
-        Assert.Equal({"firmato.txt", "Firmato"}, {Row().FileName, Row().FileDescription})
+        Using IO.File.Open(signed, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
+            Press("btnModify", New Driver().Type(signed).Type("Firmato"))
+        End Using
+        Assert.Equal({"firmato.csv", ".csv", "Firmato"}, {Row().FileName, Row().FileExtension, Row().FileDescription})
 
-        Dim exported As String = IO.Path.Combine(Folder, "esportato.txt")
+        Dim exported As String = IO.Path.Combine(Folder, "esportato.csv")
         Dim d As Driver = New Driver().Type(exported).Answer(DialogResult.No)
         Press("btnExport", d)
-        Assert.Equal("uno", IO.File.ReadAllText(exported))
+        Assert.Equal("due!", IO.File.ReadAllText(exported))
         Assert.Contains("Esportazione effettuata con successo.", d.Seen.Last())
 
         ' Mono starts no viewer for a document (it has no file associations): the file is
         ' written to the temporary folder and the failure to start a viewer is shown.
-        Dim temp As String = IO.Path.Combine(IO.Path.GetTempPath(), "firmato.txt")
+        Dim temp As String = IO.Path.Combine(IO.Path.GetTempPath(), "firmato.csv")
         IO.File.Delete(temp)
         Press("btnOpen", New Driver().Answer(DialogResult.OK))
-        Assert.Equal("uno", IO.File.ReadAllText(temp))
+        Assert.Equal("due!", IO.File.ReadAllText(temp))
 
         Press("btnDelete", New Driver())
         Assert.Equal(0, Grid.DocumentFile.Rows.Count)
-        Assert.Equal({"add contratto.txt .txt Contratto 3", "modify firmato.txt Firmato 4", "delete"}, Events.ToArray())
+        Assert.Equal({"add contratto.txt .txt Contratto 3", "modify firmato.csv Firmato 4", "delete"}, Events.ToArray())
 
         d = New Driver().Answer(DialogResult.OK)
         Press("btnModify", d)
@@ -89,7 +92,7 @@ Public Class DocumentFileGridTests
         Finally
             Environment.SetEnvironmentVariable("XPLAN_TWAIN_FOLDER", Nothing)
         End Try
-        Assert.Equal({"Pagina1.bmp Prima", "Pagina2.bmp Seconda"}, Grid.DocumentFile.Cast(Of Data.Common.Entity_DocumentFileRow).Select(Function(r) r.FileName & " " & r.FileDescription).ToArray())
+        Assert.Equal({"Pagina1.png Prima", "Pagina2.png Seconda"}, Grid.DocumentFile.Cast(Of Data.Common.Entity_DocumentFileRow).Select(Function(r) r.FileName & " " & r.FileDescription).ToArray())
         Assert.Equal(8, Drawing.Image.FromStream(New IO.MemoryStream(Grid.DocumentFile(0).FileBody)).Width)
         Assert.True(Host.Enabled)
         Assert.Equal(2, Events.Count)

@@ -28,7 +28,7 @@ Namespace Controls
             ' This call is required by the Windows Form Designer.
             InitializeComponent()
             ' The fill runs on every construction, including when the designer creates the
-            ' control. Any failure leaves the list empty because cmb_Fill swallows the exception.
+            ' control. Any failure is shown by cmb_Fill and leaves the list empty.
             cmb_Fill()
 
             ' Add any initialization after the InitializeComponent() call.
@@ -153,6 +153,7 @@ Namespace Controls
                 Me.cmb.DataSource = dt
             Catch ex As Exception
                 ' Erro
+                MessageBox.Dialog.Show(ex)
             End Try
         End Sub
 
@@ -184,6 +185,7 @@ Namespace Controls
                     cmb.FindByValue(oWelleVel_Bank.Id)
                 End If
 
+                oWelleVel_Bank.Dispose()
                 oWelleVel_Bank = Nothing
             Catch ex As Exception
                 ' erro

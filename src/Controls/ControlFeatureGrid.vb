@@ -22,7 +22,7 @@ Public Class ControlFeatureGrid
                         ' the editor holds.
                         If multi_check.Checked Then
                             multi_box = CType(ControlTable.GetControlFromPosition(1, m_Features.Rows.IndexOf(featurerow)), Form.MultiBox)
-                            featurerow.FeatureValue = multi_box.Value
+                            If IsNothing(multi_box.Tag) Then featurerow.FeatureValue = multi_box.Value
                         Else
                             featurerow.FeatureValue = String.Empty
                         End If
@@ -30,7 +30,7 @@ Public Class ControlFeatureGrid
                 Else
                     For Each featurerow As Data.Common.Feature_Entity_DefaultRow In Me.m_Features
                         multi_box = CType(ControlTable.GetControlFromPosition(1, m_Features.Rows.IndexOf(featurerow)), Form.MultiBox)
-                        featurerow.FeatureValue = multi_box.Value
+                        If IsNothing(multi_box.Tag) Then featurerow.FeatureValue = multi_box.Value
                     Next
                 End If
             End If
@@ -90,11 +90,12 @@ Public Class ControlFeatureGrid
                     ' Looks up the feature's type by IdFeature; if several rows match, only the
                     ' first is used.
                     featuretyperows = featuretypetable.Select(featuretypetable.IdColumn.Caption & "=" & featurerow.IdFeature)
-                    ' With no type row the editor shows the error text, and reading Features
-                    ' writes that text back into FeatureValue.
+                    ' With no type row the editor shows the error text; its Tag marks it, so reading
+                    ' Features keeps the stored FeatureValue.
                     If featuretyperows.Length = 0 Then
                         multi_box.Format = xPlanToolkit.Drawing.Format.Common.Value.Text
                         multi_box.Value = "Errore: tipo non esistente"
+                        multi_box.Tag = multi_box.Value
                     Else
                         multi_box.Format = CType(featuretyperows(0)(featuretypetable.IdTypeColumn.Caption), xPlanToolkit.Drawing.Format.Common.Value)
                         If multi_box.Format = xPlanToolkit.Drawing.Format.Common.Value.ListValue Then

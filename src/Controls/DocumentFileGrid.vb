@@ -123,17 +123,19 @@ Public Class DocumentFileGrid
                         Dim mDescrizione As String = InputBox("Descrizione...", "Inserire una descrizione per il documento.")
                         If mDescrizione.Length > 0 Then
                             Dim FInfo As New System.IO.FileInfo(.FileName)
-                            Dim fs As New System.IO.FileStream(FInfo.FullName, System.IO.FileMode.Open)
-                            ' CInt limits the size to Integer.MaxValue bytes; larger files
-                            ' overflow and end up in the Catch.
-                            Dim buffer(CInt(fs.Length) - 1) As Byte
-                            fs.Read(buffer, 0, fs.Length)
-                            fs.Dispose()
-                            ' Cells 2 and 3 are FileName and FileDescription. Only these two
-                            ' fields change in the table; the new body and extension reach the
-                            ' host only through the event.
+                            Dim buffer() As Byte
+                            Using fs As New System.IO.FileStream(FInfo.FullName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                                ' CInt limits the size to Integer.MaxValue bytes; larger files
+                                ' overflow and end up in the Catch.
+                                ReDim buffer(CInt(fs.Length) - 1)
+                                fs.Read(buffer, 0, fs.Length)
+                            End Using
+                            ' Cells 2 and 3 are FileName and FileDescription; the new body and
+                            ' extension go into the row as well.
                             DGW.SelectedRows(0).Cells(2).Value = FInfo.Name
                             DGW.SelectedRows(0).Cells(3).Value = mDescrizione
+                            currentrow(0).FileBody = buffer
+                            currentrow(0).FileExtension = FInfo.Extension
                             RaiseEvent ModifyDocumentFile(Id, buffer, FInfo.Name, FInfo.Extension, mDescrizione)
                         End If
                     End If
@@ -311,8 +313,8 @@ Public Class DocumentFileGrid
                             '................
                             row.Id = 0
                             row.FileBody = Datamem
-                            row.FileName = mDocumentName & ".bmp"
-                            row.FileExtension = ".bmp"
+                            row.FileName = mDocumentName & ".png"
+                            row.FileExtension = ".png"
                             row.FileDescription = mDocumentDescrizione
                             ' Mono's grid cannot paint a bound row without an icon while the next
                             ' page is asked for; Grid_Fill puts the file-type icon in after the last page.
@@ -324,6 +326,7 @@ Public Class DocumentFileGrid
                             RaiseEvent AddNewDocumentFile(Datamem, row.FileName, row.FileExtension, row.FileDescription)
                         End If
                     End If
+                    mImg.Dispose()
                 Next
                 ' Refreshed once after all pages, not after each one.
                 Call Grid_Fill()

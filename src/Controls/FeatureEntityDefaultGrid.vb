@@ -165,7 +165,7 @@ Public Class FeatureEntityDefaultGrid
                                MessageBoxButtons.OK, xPlanToolkit.Windows.Form.MessageBox.Dialog.Icon.Warning)
                     End If
                 Case FeatureEntityDefaultPanel.StatusType.Edit
-                    findRows(0).FeatureValueDescription = FeatureDescription
+                    findRows(0).FeatureDescription = FeatureDescription
                     findRows(0).FeatureValue = FeatureValue
                     findRows(0).FeatureValueDescription = FeatureValueDescription
                     Grid_Fill()

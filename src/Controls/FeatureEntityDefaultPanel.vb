@@ -96,7 +96,7 @@ Public Class FeatureEntityDefaultPanel
             Me.cmbFeature.DataSource = dtFeature
 
         Catch ex As Exception
-
+            xPlanToolkit.Windows.Form.MessageBox.Dialog.Show(ex)
         End Try
     End Sub
 

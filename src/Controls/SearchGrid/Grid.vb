@@ -173,6 +173,7 @@ Namespace Controls.SearchGrid
             If service.ShowDialog(f) = DialogResult.OK Then
                 value = f.m_Items
             End If
+            f.Dispose()
 
             Return value
         End Function

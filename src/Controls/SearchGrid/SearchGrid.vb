@@ -51,7 +51,7 @@ Public Class SearchGrid
             ControlTable.RowStyles.Add(New RowStyle(SizeType.Absolute, 28))
             ControlTable.Controls.Add(I.Control, 1, m_Items.IndexOf(I))
 
-            Me.Height = Me.pnlTop.Height
+            Me.Height = If(pnlControl.Visible, m_Items.Count * 30 + Me.pnlTop.Height + 4, Me.pnlTop.Height)
 
         Catch ex As Exception
             xPlanToolkit.Windows.Form.MessageBox.Dialog.Show(ex)

@@ -26,6 +26,7 @@ Namespace Controls.SearchGrid
                     m_Items.Add(oItem)
                     lstItems.Items.Add(oItem)
                 End If
+                f.Dispose()
                 f = Nothing
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Errore...", MessageBoxButtons.OK, MessageBoxIcon.Error)
