@@ -198,7 +198,7 @@ Partial Class frmRelationShip
         '
         Me.ColumnImage.DataPropertyName = "Image"
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
-        DataGridViewCellStyle3.NullValue = "WelleVel.My.Resources.Resources.trash_empty"
+        DataGridViewCellStyle3.NullValue = Global.ElsaVan.My.Resources.Resources.trash__empty_
         Me.ColumnImage.DefaultCellStyle = DataGridViewCellStyle3
         Me.ColumnImage.HeaderText = ""
         Me.ColumnImage.Name = "ColumnImage"

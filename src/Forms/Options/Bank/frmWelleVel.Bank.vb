@@ -112,6 +112,7 @@ Public Class frmWelleVel_Bank
         If objFrm.ShowDialog = DialogResult.OK Then
             Grid_Fill()
         End If
+        objFrm.Dispose()
         objFrm = Nothing
 
     End Sub
@@ -132,6 +133,7 @@ Public Class frmWelleVel_Bank
                 If objFrm.ShowDialog = DialogResult.OK Then
                     Grid_Fill()
                 End If
+                objFrm.Dispose()
                 objFrm = Nothing
             End If
 
