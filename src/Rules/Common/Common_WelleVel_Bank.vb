@@ -43,22 +43,22 @@ Public Module Common_WelleVel_Bank
     Friend Function AddNew(ByVal DT As Data.Common.Common_WelleVel_BankDataTable, ByVal CommandConnection As DataAccess.CommandConnection) As Long
         Security.HavePermission(Security.Entity_Options, Rules.Security.PermitionType.Write)
         Dim Id As Long
-        Dim ClosedCommandConnection As Boolean = False
+        Dim OpenedConnection As Boolean = False
         'INICIO TRANSACCION
         Try
             'CHK Command
             If IsNothing(CommandConnection) Then
-                ClosedCommandConnection = True
+                OpenedConnection = True
                 CommandConnection = New DataAccess.CommandConnection(Setting.SettingArchive.StringConnection)
             End If
             Id = DataAccess.cmdInsert(DT, CommandConnection, False)
             'COMMIT TRANSACTION
-            If ClosedCommandConnection Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If ClosedCommandConnection Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If ClosedCommandConnection Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
         Return Id
     End Function
@@ -71,12 +71,12 @@ Public Module Common_WelleVel_Bank
     ''' <param name="DT_M">DataTable con gli oggetti da aggiornare</param>
     Friend Sub Modify(ByVal DT_M As Data.Common.Common_WelleVel_BankDataTable, ByVal CommandConnection As DataAccess.CommandConnection)
         Security.HavePermission(Security.Entity_Options, Rules.Security.PermitionType.Write)
-        Dim ClosedCommandConnection As Boolean = False
+        Dim OpenedConnection As Boolean = False
         'INICIO TRANSACCION
         Try
             'CHK Command
             If IsNothing(CommandConnection) Then
-                ClosedCommandConnection = True
+                OpenedConnection = True
                 CommandConnection = New DataAccess.CommandConnection(Setting.SettingArchive.StringConnection)
             End If
             ' Only the first row of DT_M is used; an empty table throws. The stored row is
@@ -88,12 +88,12 @@ Public Module Common_WelleVel_Bank
             xPlanToolkit.Common.DataTable.Utility.CopyRow(DT_M.Rows(0), DT.Rows(0), DT)
             DataAccess.cmdModify(DT, CommandConnection)
             'COMMIT TRANSACTION
-            If ClosedCommandConnection Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If ClosedCommandConnection Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If ClosedCommandConnection Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
     End Sub
 #End Region
@@ -102,12 +102,12 @@ Public Module Common_WelleVel_Bank
 
     Friend Sub Delete(ByVal Id As Int32, ByVal CommandConnection As DataAccess.CommandConnection)
         Security.HavePermission(Security.Entity_Options, Rules.Security.PermitionType.Write)
-        Dim ClosedCommandConnection As Boolean = False
+        Dim OpenedConnection As Boolean = False
         'INIZIO TRANSACTION 
         Try
             'CHK Command
             If IsNothing(CommandConnection) Then
-                ClosedCommandConnection = True
+                OpenedConnection = True
                 CommandConnection = New DataAccess.CommandConnection(Setting.SettingArchive.StringConnection)
             End If
             Dim DT As New Data.Common.Common_WelleVel_BankDataTable
@@ -125,12 +125,12 @@ Public Module Common_WelleVel_Bank
             '-- DELETE
             DataAccess.cmdDelete(DT.TableName, " WHERE " & DT.IdColumn.Caption & " = " & Id, CommandConnection)
             'COMMIT TRANSACTION
-            If ClosedCommandConnection Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If ClosedCommandConnection Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If ClosedCommandConnection Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
     End Sub
 #End Region
@@ -141,7 +141,7 @@ Public Module Common_WelleVel_Bank
     ''' clause valid in that place, such as a WHERE.
     ''' </summary>
     Friend Function GetList(ByVal Condition As String, ByVal CommandConnection As DataAccess.CommandConnection) As Data.Common.Common_WelleVel_BankDataTable
-        Dim ClosedCommandConnection As Boolean = False
+        Dim OpenedConnection As Boolean = False
         'INICIO TRANSACCION
         Dim DT As Data.Common.Common_WelleVel_BankDataTable
         Dim Q As String
@@ -149,7 +149,7 @@ Public Module Common_WelleVel_Bank
         Try
             'CHK Command
             If IsNothing(CommandConnection) Then
-                ClosedCommandConnection = True
+                OpenedConnection = True
                 CommandConnection = New DataAccess.CommandConnection(Setting.SettingArchive.StringConnection)
             End If
             DT_Common_WelleVel_Bank = New Data.Common.Common_WelleVel_BankDataTable
@@ -159,18 +159,18 @@ Public Module Common_WelleVel_Bank
             DT = DataAccess.cmdSelect(DT_Common_WelleVel_Bank, Q, CommandConnection)
 
             'COMMIT TRANSACTION
-            If ClosedCommandConnection Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If ClosedCommandConnection Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If ClosedCommandConnection Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
         Return DT
     End Function
 
     Friend Function GetSingle(ByVal Id As Long, ByVal CommandConnection As DataAccess.CommandConnection) As Data.Common.Common_WelleVel_BankDataTable
-        Dim ClosedCommandConnection As Boolean = False
+        Dim OpenedConnection As Boolean = False
         'INICIO TRANSACCION
         Dim DT As Data.Common.Common_WelleVel_BankDataTable
         Dim Q As String
@@ -178,7 +178,7 @@ Public Module Common_WelleVel_Bank
         Try
             'CHK Command
             If IsNothing(CommandConnection) Then
-                ClosedCommandConnection = True
+                OpenedConnection = True
                 CommandConnection = New DataAccess.CommandConnection(Setting.SettingArchive.StringConnection)
             End If
             DT_Common_WelleVel_Bank = New Data.Common.Common_WelleVel_BankDataTable
@@ -187,12 +187,12 @@ Public Module Common_WelleVel_Bank
             ' this Id.
             DT = GetList(" WHERE " & DT_Common_WelleVel_Bank.IdColumn.Caption & " = " & Id, CommandConnection)
             'COMMIT TRANSACTION
-            If ClosedCommandConnection Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If ClosedCommandConnection Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If ClosedCommandConnection Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
         Return DT
     End Function

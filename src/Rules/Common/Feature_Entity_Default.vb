@@ -14,12 +14,12 @@ Public Module Feature_Entity_Default
                       Optional ByVal CommandConnection As DataAccess.CommandConnection = Nothing)
         ' Permission is checked against the entity being written, before any connection is opened.
         Security.HavePermission(EntityName, Security.PermitionType.Write)
-        Dim ClosedCommandConnection As Boolean = False
+        Dim OpenedConnection As Boolean = False
         'INICIO TRANSACCION
         Try
             'CHK Command
             If IsNothing(CommandConnection) Then
-                ClosedCommandConnection = True
+                OpenedConnection = True
                 CommandConnection = New DataAccess.CommandConnection(Setting.SettingArchive.StringConnection)
             End If
             ' The delete runs on the same connection as the inserts, so both commit or roll back
@@ -36,14 +36,14 @@ Public Module Feature_Entity_Default
             Next
             DataAccess.cmdInsert(DT_Feature_Entity_Default, CommandConnection, False)
             'COMMIT TRANSACTION
-            If ClosedCommandConnection Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
             ' Only a connection this method opened is rolled back and closed here; a caller's
             ' transaction is left open for the caller.
-            If ClosedCommandConnection Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If ClosedCommandConnection Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
     End Sub
 #End Region
@@ -58,22 +58,22 @@ Public Module Feature_Entity_Default
         ' Permission is checked against the options entity, not against the entity the rows belong
         ' to.
         Security.HavePermission(Rules.Security.Entity_Options, Security.PermitionType.Write)
-        Dim ClosedCommandConnection As Boolean = False
+        Dim OpenedConnection As Boolean = False
         'INICIO TRANSACCION
         Try
             'CHK Command
             If IsNothing(CommandConnection) Then
-                ClosedCommandConnection = True
+                OpenedConnection = True
                 CommandConnection = New DataAccess.CommandConnection(Setting.SettingArchive.StringConnection)
             End If
             DataAccess.cmdModify(DT, CommandConnection)
             'COMMIT TRANSACTION
-            If ClosedCommandConnection Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If ClosedCommandConnection Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If ClosedCommandConnection Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
     End Sub
 #End Region
@@ -85,12 +85,12 @@ Public Module Feature_Entity_Default
     Friend Sub Delete(ByVal EntityName As String, _
                       Optional ByVal CommandConnection As DataAccess.CommandConnection = Nothing)
         Security.HavePermission(EntityName, Security.PermitionType.Write)
-        Dim ClosedCommandConnection As Boolean = False
+        Dim OpenedConnection As Boolean = False
         'INIZIO TRANSACTION 
         Try
             'CHK Command
             If IsNothing(CommandConnection) Then
-                ClosedCommandConnection = True
+                OpenedConnection = True
                 CommandConnection = New DataAccess.CommandConnection(Setting.SettingArchive.StringConnection)
             End If
             '-- DELETE
@@ -101,12 +101,12 @@ Public Module Feature_Entity_Default
                                  " WHERE " & DT.EntityNameColumn.Caption & " ='" & Replace(EntityName, "'", "''") & "'", _
                                  CommandConnection)
             'COMMIT TRANSACTION
-            If ClosedCommandConnection Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If ClosedCommandConnection Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If ClosedCommandConnection Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
     End Sub
 #End Region
@@ -120,7 +120,7 @@ Public Module Feature_Entity_Default
     ''' </summary>
     Public Function GetList(ByVal EntityName As String, _
                             Optional ByVal CommandConnection As DataAccess.CommandConnection = Nothing) As Data.Common.Feature_Entity_DefaultDataTable
-        Dim ClosedCommandConnection As Boolean = False
+        Dim OpenedConnection As Boolean = False
         'INICIO TRANSACCION
         Dim DT As Data.Common.Feature_Entity_DefaultDataTable
         Dim Q As String
@@ -128,7 +128,7 @@ Public Module Feature_Entity_Default
         Try
             'CHK Command
             If IsNothing(CommandConnection) Then
-                ClosedCommandConnection = True
+                OpenedConnection = True
                 CommandConnection = New DataAccess.CommandConnection(Setting.SettingArchive.StringConnection)
             End If
             DT_Feature_Entity_Default = New Data.Common.Feature_Entity_DefaultDataTable
@@ -138,12 +138,12 @@ Public Module Feature_Entity_Default
             Field_Fill(DT)
 
             'COMMIT TRANSACTION
-            If ClosedCommandConnection Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If ClosedCommandConnection Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If ClosedCommandConnection Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
         Return DT
     End Function
@@ -154,7 +154,7 @@ Public Module Feature_Entity_Default
     ''' </summary>
     Public Function GetList(ByVal Id As Long, _
                             Optional ByVal CommandConnection As DataAccess.CommandConnection = Nothing) As Data.Common.Feature_Entity_DefaultDataTable
-        Dim ClosedCommandConnection As Boolean = False
+        Dim OpenedConnection As Boolean = False
         'INICIO TRANSACCION
         Dim DT As Data.Common.Feature_Entity_DefaultDataTable
         Dim Q As String
@@ -162,7 +162,7 @@ Public Module Feature_Entity_Default
         Try
             'CHK Command
             If IsNothing(CommandConnection) Then
-                ClosedCommandConnection = True
+                OpenedConnection = True
                 CommandConnection = New DataAccess.CommandConnection(Setting.SettingArchive.StringConnection)
             End If
             DT_Feature_Entity_Default = New Data.Common.Feature_Entity_DefaultDataTable
@@ -171,12 +171,12 @@ Public Module Feature_Entity_Default
             Field_Fill(DT)
 
             'COMMIT TRANSACTION
-            If ClosedCommandConnection Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If ClosedCommandConnection Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
             Throw ex
         Finally
-            If ClosedCommandConnection Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
         Return DT
     End Function

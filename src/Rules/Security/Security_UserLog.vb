@@ -6,52 +6,52 @@ Namespace Rules.Security
 Public Module Security_UserLog
 
 	''' <summary>
-	''' When no connection is passed, bRoolBack marks that this method owns one: it commits, rolls
-	''' back on error and closes it. A passed connection is left open and uncommitted for the
+	''' When no connection is passed, OpenedConnection marks that this method owns one: it commits,
+	''' rolls back on error and closes it. A passed connection is left open and uncommitted for the
 	''' caller. The other methods here follow the same rule.
 	''' </summary>
 	Public Function AddNew(ByVal DT As Security_UserLogDataTable, Optional ByVal CommandConnection As CommandConnection = Nothing) As Int64
-		Dim bRoolBack As Boolean = False
+		Dim OpenedConnection As Boolean = False
 
 		Try
 			If IsNothing(CommandConnection) Then
-				bRoolBack = True
+				OpenedConnection = True
 				CommandConnection = New CommandConnection(Setting.SettingArchive.StringConnection)
 			End If
 
 			AddNew = DataAccess.cmdInsert(DT, CommandConnection, True)
 
-			If bRoolBack Then CommandConnection.Transaction.Commit()
+			If OpenedConnection Then CommandConnection.Transaction.Commit()
 		Catch ex As Exception
-			If bRoolBack Then CommandConnection.Transaction.Rollback()
+			If OpenedConnection Then CommandConnection.Transaction.Rollback()
 
 			Throw ex
 		Finally
-			If bRoolBack Then CommandConnection.Connection.Close()
+			If OpenedConnection Then CommandConnection.Connection.Close()
 		End Try
 	End Function
 
 	Public Sub Delete(ByVal Id As Integer, ByVal CommandConnection As CommandConnection)
 		Common.HavePermission(Common.Entity_Security, Common.PermitionType.Write)
 
-		Dim bRoolBack As Boolean = False
+		Dim OpenedConnection As Boolean = False
 
 		Try
 			If IsNothing(CommandConnection) Then
-				bRoolBack = True
+				OpenedConnection = True
 				CommandConnection = New CommandConnection(Setting.SettingArchive.StringConnection)
 			End If
 
 			Dim DT As New Security_UserLogDataTable
 			DataAccess.cmdDelete(DT.TableName, " WHERE " & DT.IdColumn.Caption & " = " & Id, CommandConnection)
 
-			If bRoolBack Then CommandConnection.Transaction.Commit()
+			If OpenedConnection Then CommandConnection.Transaction.Commit()
 		Catch ex As Exception
-			If bRoolBack Then CommandConnection.Transaction.Rollback()
+			If OpenedConnection Then CommandConnection.Transaction.Rollback()
 
 			Throw ex
 		Finally
-			If bRoolBack Then CommandConnection.Connection.Close()
+			If OpenedConnection Then CommandConnection.Connection.Close()
 		End Try
 	End Sub
 
@@ -62,11 +62,11 @@ Public Module Security_UserLog
 	Public Function GetList(ByVal Condition As String, Optional ByVal CommandConnection As CommandConnection = Nothing) As Security_UserLogDataTable
 		Common.HavePermission(Common.Entity_Security, Common.PermitionType.Write)
 
-		Dim bRoolBack As Boolean = False
+		Dim OpenedConnection As Boolean = False
 
 		Try
 			If IsNothing(CommandConnection) Then
-				bRoolBack = True
+				OpenedConnection = True
 				CommandConnection = New CommandConnection(Setting.SettingArchive.StringConnection)
 			End If
 
@@ -83,24 +83,24 @@ Public Module Security_UserLog
 				Row.LogAction = IIf(Row.IdLogAction = 0, "Entrata", "Uscita")
 			Next
 
-			If bRoolBack Then CommandConnection.Transaction.Commit()
+			If OpenedConnection Then CommandConnection.Transaction.Commit()
 		Catch ex As Exception
-			If bRoolBack Then CommandConnection.Transaction.Rollback()
+			If OpenedConnection Then CommandConnection.Transaction.Rollback()
 
 			Throw ex
 		Finally
-			If bRoolBack Then CommandConnection.Connection.Close()
+			If OpenedConnection Then CommandConnection.Connection.Close()
 		End Try
 	End Function
 
 	Public Function GetSingle(ByVal Id As Int64, ByVal CommandConnection As CommandConnection) As Security_UserLogDataTable
 		Common.HavePermission(Common.Entity_Security, Common.PermitionType.Write)
 
-		Dim bRoolBack As Boolean = False
+		Dim OpenedConnection As Boolean = False
 
 		Try
 			If IsNothing(CommandConnection) Then
-				bRoolBack = True
+				OpenedConnection = True
 				CommandConnection = New CommandConnection(Setting.SettingArchive.StringConnection)
 			End If
 
@@ -110,24 +110,24 @@ Public Module Security_UserLog
 			' only here.
 			GetSingle = GetList(" WHERE " & DT.IdColumn.Caption & " = " & Id, CommandConnection)
 
-			If bRoolBack Then CommandConnection.Transaction.Commit()
+			If OpenedConnection Then CommandConnection.Transaction.Commit()
 		Catch ex As Exception
-			If bRoolBack Then CommandConnection.Transaction.Rollback()
+			If OpenedConnection Then CommandConnection.Transaction.Rollback()
 
 			Throw ex
 		Finally
-			If bRoolBack Then CommandConnection.Connection.Close()
+			If OpenedConnection Then CommandConnection.Connection.Close()
 		End Try
 	End Function
 
 	Public Function GetListByIdUser(ByVal IdUser As Int64, ByVal DateFrom As Date, ByVal DateTo As Date, Optional ByVal CommandConnection As CommandConnection = Nothing) As Security_UserLogDataTable
 		Common.HavePermission(Common.Entity_Security, Common.PermitionType.Write)
 
-		Dim bRoolBack As Boolean = False
+		Dim OpenedConnection As Boolean = False
 
 		Try
 			If IsNothing(CommandConnection) Then
-				bRoolBack = True
+				OpenedConnection = True
 				CommandConnection = New CommandConnection(Setting.SettingArchive.StringConnection)
 			End If
 
@@ -138,13 +138,13 @@ Public Module Security_UserLog
 										" AND [" & DT.LogDateColumn.Caption & "]<" & xPlanToolkit.SQL.QueryFormat.DateTime(New Date(DateTo.Year, DateTo.Month, DateTo.Day, 0, 0, 0).AddDays(1)) &
 										" AND " & DT.IdUserColumn.Caption & " = " & IdUser, CommandConnection)
 
-			If bRoolBack Then CommandConnection.Transaction.Commit()
+			If OpenedConnection Then CommandConnection.Transaction.Commit()
 		Catch ex As Exception
-			If bRoolBack Then CommandConnection.Transaction.Rollback()
+			If OpenedConnection Then CommandConnection.Transaction.Rollback()
 
 			Throw ex
 		Finally
-			If bRoolBack Then CommandConnection.Connection.Close()
+			If OpenedConnection Then CommandConnection.Connection.Close()
 		End Try
 	End Function
 

@@ -54,11 +54,11 @@ Partial Public Module Feature
     Friend Function AddNew(ByVal Description As String, ByVal IdType As xPlanToolkit.Drawing.Format.Common.Value, ByVal CommandConnection As CommandConnection) As Int64
         Rules.Security.Common.HavePermission(Rules.Security.Common.Entity_Options, Rules.Security.Common.PermitionType.Write)
 
-        Dim bRoolBack As Boolean = False
+        Dim OpenedConnection As Boolean = False
 
         Try
             If IsNothing(CommandConnection) Then
-                bRoolBack = True
+                OpenedConnection = True
                 CommandConnection = New CommandConnection(SettingArchive.StringConnection)
             End If
 
@@ -73,24 +73,24 @@ Partial Public Module Feature
 
             AddNew = DataAccess.cmdInsert(DT, CommandConnection)
 
-            If bRoolBack Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If bRoolBack Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
 
             Throw ex
         Finally
-            If bRoolBack Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
     End Function
 
     Friend Sub Modify(ByVal Description As String, ByVal IdType As xPlanToolkit.Drawing.Format.Common.Value, ByVal Id As Int64, ByVal CommandConnection As DataAccess.CommandConnection)
         Rules.Security.Common.HavePermission(Rules.Security.Common.Entity_Options, Security.Common.PermitionType.Write)
 
-        Dim bRoolBack As Boolean = False
+        Dim OpenedConnection As Boolean = False
 
         Try
             If IsNothing(CommandConnection) Then
-                bRoolBack = True
+                OpenedConnection = True
                 CommandConnection = New CommandConnection(SettingArchive.StringConnection)
             End If
 
@@ -110,25 +110,25 @@ Partial Public Module Feature
 
             DataAccess.cmdModify(DT, CommandConnection)
 
-            If bRoolBack Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
 
-            If bRoolBack Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
 
             Throw ex
         Finally
-            If bRoolBack Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
     End Sub
 
     Friend Sub Delete(ByVal Id As Integer, ByVal CommandConnection As CommandConnection)
         Rules.Security.Common.HavePermission(Rules.Security.Common.Entity_Options, Rules.Security.Common.PermitionType.Write)
 
-        Dim bRoolBack As Boolean = False
+        Dim OpenedConnection As Boolean = False
 
         Try
             If IsNothing(CommandConnection) Then
-                bRoolBack = True
+                OpenedConnection = True
                 CommandConnection = New CommandConnection(SettingArchive.StringConnection)
             End If
 
@@ -139,22 +139,22 @@ Partial Public Module Feature
             ' happens before the commit.
             UpDateFeatureLibrary()
 
-            If bRoolBack Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If bRoolBack Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
 
             Throw ex
         Finally
-            If bRoolBack Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
     End Sub
 
     Friend Function GetList(ByVal Condition As String, ByVal CommandConnection As CommandConnection) As Data.Setting.FeatureDataTable
-        Dim bRoolBack As Boolean = False
+        Dim OpenedConnection As Boolean = False
 
         Try
             If IsNothing(CommandConnection) Then
-                bRoolBack = True
+                OpenedConnection = True
                 CommandConnection = New CommandConnection(SettingArchive.StringConnection)
             End If
 
@@ -172,22 +172,22 @@ Partial Public Module Feature
                 Row.Type = GetFeature_TypeString(Row.IdType)
             Next
 
-            If bRoolBack Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If bRoolBack Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
 
             Throw ex
         Finally
-            If bRoolBack Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
     End Function
 
     Friend Function GetSingle(ByVal Id As Int64, ByVal CommandConnection As CommandConnection) As Data.Setting.FeatureDataTable
-        Dim bRoolBack As Boolean = False
+        Dim OpenedConnection As Boolean = False
 
         Try
             If IsNothing(CommandConnection) Then
-                bRoolBack = True
+                OpenedConnection = True
                 CommandConnection = New CommandConnection(SettingArchive.StringConnection)
             End If
 
@@ -196,13 +196,13 @@ Partial Public Module Feature
 
             GetSingle = GetList(" WHERE " & DT.IdColumn.Caption & " = " & Id, CommandConnection)
 
-            If bRoolBack Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If bRoolBack Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
 
             Throw ex
         Finally
-            If bRoolBack Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
     End Function
 

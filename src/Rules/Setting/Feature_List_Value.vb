@@ -25,12 +25,12 @@ Namespace Rules.Setting
             ' This check runs before the Try, so a refused permission throws before any connection
             ' is opened and there is nothing to roll back.
             Security.Common.HavePermission(Security.Common.Entity_Options, Security.Common.PermitionType.Write)
-            Dim RollbackOnError As Boolean = False
+            Dim OpenedConnection As Boolean = False
             Try
-                ' RollbackOnError records that this call owns the connection. A borrowed
+                ' OpenedConnection records that this call owns the connection. A borrowed
                 ' connection is never committed, rolled back or closed here, and errors are only
                 ' rethrown to its owner.
-                If IsNothing(CommandConnection) Then RollbackOnError = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
+                If IsNothing(CommandConnection) Then OpenedConnection = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
                 Dim Tbl As New Data.Setting.Feature_List_ValueDataTable()
                 Dim Row As Data.Setting.Feature_List_ValueRow = Tbl.NewRow()
                 With Row
@@ -39,12 +39,12 @@ Namespace Rules.Setting
                 End With
                 Tbl.Rows.Add(Row)
                 AddNew = DataAccess.cmdInsert(Tbl, CommandConnection, False)
-                If RollbackOnError Then CommandConnection.Transaction.Commit()
+                If OpenedConnection Then CommandConnection.Transaction.Commit()
             Catch ex As Exception
-                If RollbackOnError Then CommandConnection.Transaction.Rollback()
+                If OpenedConnection Then CommandConnection.Transaction.Rollback()
                 Throw ex
             Finally
-                If RollbackOnError Then CommandConnection.Connection.Close()
+                If OpenedConnection Then CommandConnection.Connection.Close()
             End Try
         End Function
 
@@ -57,9 +57,9 @@ Namespace Rules.Setting
 
         Friend Sub Modify(ByVal IdFeature As Long, ByVal Value As String, ByVal Id As Long, ByVal CommandConnection As DataAccess.CommandConnection)
             Security.Common.HavePermission(Security.Common.Entity_Options, Security.Common.PermitionType.Write)
-            Dim RollbackOnError As Boolean = False
+            Dim OpenedConnection As Boolean = False
             Try
-                If IsNothing(CommandConnection) Then RollbackOnError = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
+                If IsNothing(CommandConnection) Then OpenedConnection = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
                 Dim Tbl As New Data.Setting.Feature_List_ValueDataTable()
                 ' The row is read through the same connection, so the fetch and the update share
                 ' one transaction. If no row has this Id, the table is empty and Rows(0) throws,
@@ -69,12 +69,12 @@ Namespace Rules.Setting
                 Row(Tbl.IdFeatureColumn) = IdFeature
                 Row(Tbl.ListValueColumn) = Value
                 DataAccess.cmdModify(Tbl, CommandConnection)
-                If RollbackOnError Then CommandConnection.Transaction.Commit()
+                If OpenedConnection Then CommandConnection.Transaction.Commit()
             Catch ex As Exception
-                If RollbackOnError Then CommandConnection.Transaction.Rollback()
+                If OpenedConnection Then CommandConnection.Transaction.Rollback()
                 Throw ex
             Finally
-                If RollbackOnError Then CommandConnection.Connection.Close()
+                If OpenedConnection Then CommandConnection.Connection.Close()
             End Try
         End Sub
 #End Region
@@ -86,21 +86,21 @@ Namespace Rules.Setting
 
         Friend Sub DeleteFromFeature(ByVal IdFeature As Long, ByVal CommandConnection As DataAccess.CommandConnection)
             Security.Common.HavePermission(Security.Common.Entity_Options, Security.Common.PermitionType.Write)
-            Dim RollbackOnError As Boolean = False
+            Dim OpenedConnection As Boolean = False
 
             Try
-                If IsNothing(CommandConnection) Then RollbackOnError = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
+                If IsNothing(CommandConnection) Then OpenedConnection = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
                 Dim Tbl As New Data.Setting.Feature_List_ValueDataTable()
                 ' One statement removes every list value of the feature. The column's Caption
                 ' supplies the SQL column name. IdFeature is a Long, so it is concatenated as a
                 ' bare number: a caption C and IdFeature 42 give " WHERE C = 42".
                 DataAccess.cmdDelete(Tbl.TableName, " WHERE " & Tbl.IdFeatureColumn.Caption & " = " & IdFeature, CommandConnection)
-                If RollbackOnError Then CommandConnection.Transaction.Commit()
+                If OpenedConnection Then CommandConnection.Transaction.Commit()
             Catch ex As Exception
-                If RollbackOnError Then CommandConnection.Transaction.Rollback()
+                If OpenedConnection Then CommandConnection.Transaction.Rollback()
                 Throw ex
             Finally
-                If RollbackOnError Then CommandConnection.Connection.Close()
+                If OpenedConnection Then CommandConnection.Connection.Close()
             End Try
 
         End Sub
@@ -111,21 +111,21 @@ Namespace Rules.Setting
 
         Friend Sub Delete(ByVal Id As Integer, ByVal CommandConnection As DataAccess.CommandConnection)
             Security.Common.HavePermission(Security.Common.Entity_Options, Security.Common.PermitionType.Write)
-            Dim RollbackOnError As Boolean = False
+            Dim OpenedConnection As Boolean = False
             Try
-                If IsNothing(CommandConnection) Then RollbackOnError = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
+                If IsNothing(CommandConnection) Then OpenedConnection = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
                 Dim Tbl As New Data.Setting.Feature_List_ValueDataTable()
                 DataAccess.cmdDelete(Tbl.TableName, " WHERE " & Tbl.IdColumn.Caption & " = " & Id, CommandConnection)
                 ' This runs after the delete and before the commit, so an exception here also
                 ' undoes the delete when this call owns the connection. Nothing is passed as its
                 ' second argument.
                 Feature.UpDateFeatureLibrary(0, Nothing)
-                If RollbackOnError Then CommandConnection.Transaction.Commit()
+                If OpenedConnection Then CommandConnection.Transaction.Commit()
             Catch ex As Exception
-                If RollbackOnError Then CommandConnection.Transaction.Rollback()
+                If OpenedConnection Then CommandConnection.Transaction.Rollback()
                 Throw ex
             Finally
-                If RollbackOnError Then CommandConnection.Connection.Close()
+                If OpenedConnection Then CommandConnection.Connection.Close()
             End Try
         End Sub
 
@@ -150,53 +150,53 @@ Namespace Rules.Setting
         ''' empty string selects every row.
         ''' </summary>
         Friend Function GetList(ByVal Condition As String, ByVal CommandConnection As DataAccess.CommandConnection) As ElsaVan.Data.Setting.Feature_List_ValueDataTable
-            Dim RollbackOnError As Boolean = False
+            Dim OpenedConnection As Boolean = False
             Try
-                If IsNothing(CommandConnection) Then RollbackOnError = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
+                If IsNothing(CommandConnection) Then OpenedConnection = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
                 Dim Tbl As New Data.Setting.Feature_List_ValueDataTable()
                 Dim sql As String = "SELECT * FROM " & Tbl.TableName
                 sql &= " " & Condition
                 GetList = DataAccess.cmdSelect(Tbl, sql, CommandConnection)
-                If RollbackOnError Then CommandConnection.Transaction.Commit()
+                If OpenedConnection Then CommandConnection.Transaction.Commit()
             Catch ex As Exception
-                If RollbackOnError Then CommandConnection.Transaction.Rollback()
+                If OpenedConnection Then CommandConnection.Transaction.Rollback()
                 Throw ex
             Finally
-                If RollbackOnError Then CommandConnection.Connection.Close()
+                If OpenedConnection Then CommandConnection.Connection.Close()
             End Try
         End Function
 
         Friend Function GetSingle(ByVal Id As Long, ByVal CommandConnection As DataAccess.CommandConnection) As ElsaVan.Data.Setting.Feature_List_ValueDataTable
-            Dim RollbackOnError As Boolean = False
+            Dim OpenedConnection As Boolean = False
             Try
-                If IsNothing(CommandConnection) Then RollbackOnError = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
+                If IsNothing(CommandConnection) Then OpenedConnection = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
                 Dim Tbl As New Data.Setting.Feature_List_ValueDataTable()
                 Dim sql As String = "SELECT * FROM " & Tbl.TableName
                 ' Because the connection is passed on, GetList sees it as borrowed and leaves
                 ' commit and close to this method.
                 GetSingle = GetList(" WHERE " & Tbl.IdColumn.Caption & " = " & Id, CommandConnection)
-                If RollbackOnError Then CommandConnection.Transaction.Commit()
+                If OpenedConnection Then CommandConnection.Transaction.Commit()
             Catch ex As Exception
-                If RollbackOnError Then CommandConnection.Transaction.Rollback()
+                If OpenedConnection Then CommandConnection.Transaction.Rollback()
                 Throw ex
             Finally
-                If RollbackOnError Then CommandConnection.Connection.Close()
+                If OpenedConnection Then CommandConnection.Connection.Close()
             End Try
         End Function
 
         Friend Function GetListFromFeature(ByVal IdFeature As Long, ByVal CommandConnection As DataAccess.CommandConnection) As ElsaVan.Data.Setting.Feature_List_ValueDataTable
-            Dim RollbackOnError As Boolean = False
+            Dim OpenedConnection As Boolean = False
             Try
-                If IsNothing(CommandConnection) Then RollbackOnError = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
+                If IsNothing(CommandConnection) Then OpenedConnection = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
                 Dim Tbl As New Data.Setting.Feature_List_ValueDataTable()
                 Dim sql As String = "SELECT * FROM " & Tbl.TableName & " WHERE " & Tbl.IdFeatureColumn.Caption & " = " & IdFeature
                 GetListFromFeature = GetList(" WHERE " & Tbl.IdFeatureColumn.Caption & " = " & IdFeature, CommandConnection)
-                If RollbackOnError Then CommandConnection.Transaction.Commit()
+                If OpenedConnection Then CommandConnection.Transaction.Commit()
             Catch ex As Exception
-                If RollbackOnError Then CommandConnection.Transaction.Rollback()
+                If OpenedConnection Then CommandConnection.Transaction.Rollback()
                 Throw ex
             Finally
-                If RollbackOnError Then CommandConnection.Connection.Close()
+                If OpenedConnection Then CommandConnection.Connection.Close()
             End Try
         End Function
 

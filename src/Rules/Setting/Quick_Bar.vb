@@ -56,17 +56,17 @@ Namespace Rules.Setting
 
 #Region "GetList"
         Public Function GetList(Optional ByVal CommandConnection As DataAccess.CommandConnection = Nothing) As Quick_BarDataTable
-            Dim RollbackOnError As Boolean = False
+            Dim OpenedConnection As Boolean = False
             Try
-                If IsNothing(CommandConnection) Then RollbackOnError = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
+                If IsNothing(CommandConnection) Then OpenedConnection = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
                 Dim Tbl As New Quick_BarDataTable()
                 GetList = DataAccess.cmdSelect(Tbl, "SELECT * FROM " & Tbl.TableName, CommandConnection)
-                If RollbackOnError Then CommandConnection.Transaction.Commit()
+                If OpenedConnection Then CommandConnection.Transaction.Commit()
             Catch ex As Exception
-                If RollbackOnError Then CommandConnection.Transaction.Rollback()
+                If OpenedConnection Then CommandConnection.Transaction.Rollback()
                 Throw ex
             Finally
-                If RollbackOnError Then CommandConnection.Connection.Close()
+                If OpenedConnection Then CommandConnection.Connection.Close()
             End Try
         End Function
 
@@ -74,19 +74,19 @@ Namespace Rules.Setting
 
 #Region "Is Present"
         Public Function IsPresent(ByVal EntityName As String, Optional ByVal CommandConnection As DataAccess.CommandConnection = Nothing) As Boolean
-            Dim RollbackOnError As Boolean = False
+            Dim OpenedConnection As Boolean = False
             Try
-                If IsNothing(CommandConnection) Then RollbackOnError = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
+                If IsNothing(CommandConnection) Then OpenedConnection = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
                 Dim Tbl As New Data.Setting.Quick_BarDataTable()
                 Dim sql As String = "SELECT * FROM " & Tbl.TableName & " WHERE " & Tbl.NameColumn.Caption & "='" & Replace(EntityName, "'", "''") & "'"
                 ' True when at least one row has this name; duplicate names still give True.
                 IsPresent = DataAccess.cmdSelect(Tbl, sql, CommandConnection).Rows.Count > 0
-                If RollbackOnError Then CommandConnection.Transaction.Commit()
+                If OpenedConnection Then CommandConnection.Transaction.Commit()
             Catch ex As Exception
-                If RollbackOnError Then CommandConnection.Transaction.Rollback()
+                If OpenedConnection Then CommandConnection.Transaction.Rollback()
                 Throw ex
             Finally
-                If RollbackOnError Then CommandConnection.Connection.Close()
+                If OpenedConnection Then CommandConnection.Connection.Close()
             End Try
         End Function
 #End Region

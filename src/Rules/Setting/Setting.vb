@@ -10,11 +10,11 @@ Public Module Common
     Private Function GetSetting(ByVal Name As String, Optional ByVal CommandConnection As CommandConnection = Nothing) As Data.Setting.SettingsDataTable
         Rules.Security.Common.HavePermission(Rules.Security.Common.Entity_Options, Rules.Security.Common.PermitionType.Write)
 
-        Dim bRoolBack As Boolean = False
+        Dim OpenedConnection As Boolean = False
 
         Try
             If IsNothing(CommandConnection) Then
-                bRoolBack = True
+                OpenedConnection = True
                 CommandConnection = New CommandConnection(SettingArchive.StringConnection)
             End If
 
@@ -22,13 +22,13 @@ Public Module Common
             ' Single quotes are doubled so a name like a'b becomes 'a''b' in the SQL literal.
             GetSetting = DataAccess.cmdSelect(DT, "SELECT * FROM " & DT.TableName & " WHERE " & DT.SettingsNameColumn.Caption & "='" & Replace(Name, "'", "''") & "'", CommandConnection)
 
-            If bRoolBack Then CommandConnection.Transaction.Commit()
+            If OpenedConnection Then CommandConnection.Transaction.Commit()
         Catch ex As Exception
-            If bRoolBack Then CommandConnection.Transaction.Rollback()
+            If OpenedConnection Then CommandConnection.Transaction.Rollback()
 
             Throw ex
         Finally
-            If bRoolBack Then CommandConnection.Connection.Close()
+            If OpenedConnection Then CommandConnection.Connection.Close()
         End Try
     End Function
 
