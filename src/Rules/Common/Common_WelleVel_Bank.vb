@@ -83,8 +83,7 @@ Public Module Common_WelleVel_Bank
             ' reloaded and the given values are copied onto it before the update. An Id with no
             ' stored row throws here, so the transaction rolls back.
             Dim Id As Long = CType(DT_M.Rows(0).Item(DT_M.IdColumn), Long)
-            Dim DT As New Data.Common.Common_WelleVel_BankDataTable
-            DT = GetSingle(Id, CommandConnection)
+            Dim DT As Data.Common.Common_WelleVel_BankDataTable = GetSingle(Id, CommandConnection)
             xPlanToolkit.Common.DataTable.Utility.CopyRow(DT_M.Rows(0), DT.Rows(0), DT)
             DataAccess.cmdModify(DT, CommandConnection)
             'COMMIT TRANSACTION
@@ -110,8 +109,7 @@ Public Module Common_WelleVel_Bank
                 OpenedConnection = True
                 CommandConnection = New DataAccess.CommandConnection(Setting.SettingArchive.StringConnection)
             End If
-            Dim DT As New Data.Common.Common_WelleVel_BankDataTable
-            DT = GetSingle(Id, CommandConnection)
+            Dim DT As Data.Common.Common_WelleVel_BankDataTable = GetSingle(Id, CommandConnection)
             ' Records that refer to this bank are shown in a dialog, and Cancel stops the delete.
             ' Because of this, Delete must run where a form can be shown.
             Dim DT_RelationShip As Data.Common.RelationShipDataTable = RelationShip.Check(Setting.Common.EntityName, -1, Id)
@@ -173,7 +171,6 @@ Public Module Common_WelleVel_Bank
         Dim OpenedConnection As Boolean = False
         'INICIO TRANSACCION
         Dim DT As Data.Common.Common_WelleVel_BankDataTable
-        Dim Q As String
         Dim DT_Common_WelleVel_Bank As Data.Common.Common_WelleVel_BankDataTable
         Try
             'CHK Command
@@ -182,7 +179,6 @@ Public Module Common_WelleVel_Bank
                 CommandConnection = New DataAccess.CommandConnection(Setting.SettingArchive.StringConnection)
             End If
             DT_Common_WelleVel_Bank = New Data.Common.Common_WelleVel_BankDataTable
-            Q = "SELECT * FROM " & DT_Common_WelleVel_Bank.TableName
             ' Runs on the same connection as the caller. Returns an empty table when no bank has
             ' this Id.
             DT = GetList(" WHERE " & DT_Common_WelleVel_Bank.IdColumn.Caption & " = " & Id, CommandConnection)

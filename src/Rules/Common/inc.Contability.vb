@@ -86,7 +86,6 @@ Namespace Rules.Common
 
         Public Sub ContabilityTotalPayment(ByVal idDocument As Integer, ByVal EntityName As String, ByVal SubEntityType As Integer, ByVal Import As Double)
             Dim [lib] As ILibrary
-            Dim result As System.Windows.Forms.DialogResult = System.Windows.Forms.DialogResult.OK
             For Each l As LibraryInfo In ElsaVan.Rules.Setup.Common.Library.LoadedLibrarys
                 [lib] = DirectCast(l.CreateInstance, ILibrary)
                 [lib].ContabilityTotalPayment(idDocument, EntityName, SubEntityType, Import)

@@ -234,8 +234,7 @@ Public Module Security_User
             End If
 
             Dim IdUser As Long = CLng(DT_M.Rows(0).Item(DT_M.IdColumn))
-            Dim UserDb As New Security_UserDataTable
-            UserDb = GetSingle(IdUser, CommandConnection)
+            Dim UserDb As Security_UserDataTable = GetSingle(IdUser, CommandConnection)
             If DT_M.Rows(0).Item(DT_M.UsernameColumn).ToString.ToUpper = "ADMIN" AndAlso _
                 UserDb.Rows(0).Item(UserDb.UsernameColumn).ToString.ToUpper <> "ADMIN" Then
                 Throw New Exception("Permesso negato!!!")
@@ -270,8 +269,7 @@ Public Module Security_User
                 CommandConnection = New DataAccess.CommandConnection(Rules.Setting.SettingArchive.StringConnection)
             End If
 
-            Dim User As New Security_UserDataTable
-            User = GetSingle(Id, CommandConnection)
+            Dim User As Security_UserDataTable = GetSingle(Id, CommandConnection)
             If User.Rows(0).Item(User.UsernameColumn).ToString.ToUpper = "ADMIN" Then
                 Throw New Exception("Impossibile eliminare l'amministratore")
             Else

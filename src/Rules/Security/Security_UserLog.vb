@@ -105,7 +105,6 @@ Public Module Security_UserLog
 			End If
 
 			Dim DT As New Security_UserLogDataTable
-			Dim SQLString As String = "SELECT * FROM " & DT.TableName
 			' The connection is passed on, so GetList never owns it and commit or rollback happens
 			' only here.
 			GetSingle = GetList(" WHERE " & DT.IdColumn.Caption & " = " & Id, CommandConnection)

@@ -66,8 +66,7 @@ Public Module Security_UserPermition
                 CommandConnection = New DataAccess.CommandConnection(Rules.Setting.SettingArchive.StringConnection)
             End If
 
-            Dim DT_Security_UserPermition As New Security_UserPermitionDataTable
-            DT_Security_UserPermition = GetSingle(Id, CommandConnection)
+            Dim DT_Security_UserPermition As Security_UserPermitionDataTable = GetSingle(Id, CommandConnection)
 
             Dim User As Security_UserDataTable = Security_User.GetSingle(CLng(DT_Security_UserPermition.Rows(0)(DT_Security_UserPermition.IdUserColumn)), CommandConnection)
             If User.Rows(0)(User.UsernameColumn) = "Admin" AndAlso DT_Security_UserPermition.Rows(0)(DT_Security_UserPermition.EntityNameColumn) = Common.Entity_Security Then
@@ -139,7 +138,6 @@ Public Module Security_UserPermition
 
             Dim DT As New Security_UserPermitionDataTable
 
-            Dim strSELECT As String = "SELECT * FROM " & DT.TableName
             Dim DtReturn As Security_UserPermitionDataTable
             DtReturn = GetList(" WHERE " & DT.IdColumn.Caption & " = " & Id, CommandConnection)
 

@@ -94,10 +94,9 @@ Partial Public Module Feature
                 CommandConnection = New CommandConnection(SettingArchive.StringConnection)
             End If
 
-            Dim DT As New Data.Setting.FeatureDataTable
             ' Read through the same connection so it sees this transaction; an unknown Id leaves
             ' no row and Rows(0) throws, rolling back.
-            DT = GetSingle(Id, CommandConnection)
+            Dim DT As Data.Setting.FeatureDataTable = GetSingle(Id, CommandConnection)
             ' Defaults are reset only when the type actually changes, and before the new type is
             ' saved. UpDateFeatureLibrary gets no connection, so its writes are not passed this
             ' transaction.
@@ -192,8 +191,6 @@ Partial Public Module Feature
             End If
 
             Dim DT As New Data.Setting.FeatureDataTable
-            Dim SQLString As String = "SELECT * FROM " & DT.TableName
-
             GetSingle = GetList(" WHERE " & DT.IdColumn.Caption & " = " & Id, CommandConnection)
 
             If OpenedConnection Then CommandConnection.Transaction.Commit()

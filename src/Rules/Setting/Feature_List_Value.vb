@@ -60,11 +60,10 @@ Namespace Rules.Setting
             Dim OpenedConnection As Boolean = False
             Try
                 If IsNothing(CommandConnection) Then OpenedConnection = True : CommandConnection = New DataAccess.CommandConnection(SettingArchive.StringConnection)
-                Dim Tbl As New Data.Setting.Feature_List_ValueDataTable()
                 ' The row is read through the same connection, so the fetch and the update share
                 ' one transaction. If no row has this Id, the table is empty and Rows(0) throws,
                 ' which rolls back when the connection is owned.
-                Tbl = GetSingle(Id, CommandConnection)
+                Dim Tbl As Data.Setting.Feature_List_ValueDataTable = GetSingle(Id, CommandConnection)
                 Dim Row As DataRow = Tbl.Rows(0)
                 Row(Tbl.IdFeatureColumn) = IdFeature
                 Row(Tbl.ListValueColumn) = Value

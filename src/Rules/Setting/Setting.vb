@@ -36,10 +36,9 @@ Public Module Common
         Dim CC As New CommandConnection(SettingArchive.StringConnection)
 
         Try
-            Dim DT As New Data.Setting.SettingsDataTable
             ' The setting row must already exist; with no match Rows(0) throws and the transaction
             ' is rolled back, so no row is ever inserted here.
-            DT = GetSetting(Name, CC)
+            Dim DT As Data.Setting.SettingsDataTable = GetSetting(Name, CC)
             DT.Rows(0)(DT.SettingsNameColumn.Caption) = Name
             DT.Rows(0)(DT.SettingsValueColumn.Caption) = Value
 
