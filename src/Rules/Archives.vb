@@ -1,12 +1,6 @@
 Imports xPlanToolkit
 Imports xPlanToolkit.Common
-Imports ElsaVan.Setup.Configuration
-Imports ElsaVan.DataAccess
 Imports ElsaVan.Rules.Setting
-
-Imports ElsaVan.Setting.Configuration
-Imports ElsaVan.Global
-
 Imports System.IO
 Namespace Rules
 Public Module Archives

@@ -1,11 +1,8 @@
 Imports ElsaVan.Data.Common
 Imports ElsaVan.Rules.Setting
-Imports ElsaVan.DataAccess
 Imports System.IO
 Imports xPlanToolkit.IO.Directory
 Imports xPlanToolkit.Windows.Form
-Imports ElsaVan.Setting.Configuration
-Imports ElsaVan.Setup.Configuration
 
 Namespace Rules
 Public Module BackUp

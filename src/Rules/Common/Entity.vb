@@ -1,4 +1,3 @@
-Imports ElsaVan.Setup.Configuration
 Imports ElsaVan.Common
 Imports ElsaVan.Rules.Setup
 Imports ElsaVan.Rules.Setup.Common

@@ -1,5 +1,3 @@
-Imports ElsaVan.Setup.Configuration
-Imports ElsaVan.Setting.Configuration
 Imports ElsaVan.Common
 Imports ElsaVan.Forms
 Imports ElsaVan.Rules.Setup.Common

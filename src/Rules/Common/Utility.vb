@@ -1,7 +1,4 @@
-Imports ElsaVan.DataAccess
 Imports xPlanToolkit.Windows.Form
-Imports ElsaVan.Setting.Configuration
-Imports ElsaVan.Global
 Imports xPlanToolkit.Common.Controls.FiscalCodeBox.FiscalCodeBoxData
 Namespace Rules.Common
 Public Module Utility

@@ -1,4 +1,3 @@
-Imports DataAccess
 Imports xPlanToolkit.SQL
 Imports ElsaVan.Data.Security
 

@@ -1,6 +1,5 @@
 Option Explicit On
 Imports ElsaVan.Data.Setting
-Imports ElsaVan.Data.Setting.Feature_List_ValueTableAdapters
 Imports xPlanToolkit.Drawing
 Imports System.Web
 Imports ElsaVan.Rules.Security

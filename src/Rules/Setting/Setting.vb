@@ -1,5 +1,3 @@
-Imports DataAccess
-
 Namespace Rules.Setting
 Public Module Common
 
