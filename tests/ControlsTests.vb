@@ -169,7 +169,7 @@ Public Class ControlsTests
                                                    Driver.Part(Of TextBox)(f, "txtName").Text = "City"
                                                    Driver.Part(Of System.Windows.Forms.Button)(f, "btnOK").PerformClick()
                                                End Sub)
-        d.Then(Of Controls.SearchGrid.frmItemsEditor)(Sub(f) Driver.Part(Of System.Windows.Forms.Button)(f, "Button1").PerformClick())
+        d.Then(Of Controls.SearchGrid.frmItemsEditor)(Sub(f) Driver.Part(Of System.Windows.Forms.Button)(f, "btnOK").PerformClick())
         Dim edited = CType(editor.EditValue(Nothing, New EditorService, New List(Of Controls.SearchGrid.Item) From {filters(0)}), List(Of Controls.SearchGrid.Item))
         d.Finish()
         Assert.Equal({"Nome", "Città"}, edited.Select(Function(i) i.Caption).ToArray())

@@ -1,4 +1,3 @@
-Imports xPlanToolkit.Windows.Theming
 Namespace Controls
     <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
     Public Class Button

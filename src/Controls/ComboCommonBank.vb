@@ -141,10 +141,7 @@ Namespace Controls
                 End If
 
                 ' Cria DataTable
-                Dim dt As New Data.Common.Common_WelleVel_BankDataTable
-
-                ' This replaces the table created just above, so only the GetList result is bound.
-                dt = ElsaVan.Rules.Common.Common_WelleVel_Bank.GetList
+                Dim dt As Data.Common.Common_WelleVel_BankDataTable = ElsaVan.Rules.Common.Common_WelleVel_Bank.GetList
 
                 ' Display and value members are set before DataSource, so the first bind already
                 ' uses them. Both are named by column Caption, which must match the column names.
@@ -196,8 +193,7 @@ Namespace Controls
 
 #Region "ReQuery"
         ''' <summary>
-        ''' Public reload using the same fill as construction, with the same silent handling of
-        ''' errors.
+        ''' Public reload using the same fill as construction, with the same handling of errors.
         ''' </summary>
         Public Sub ReQuery()
             cmb_Fill()

@@ -61,7 +61,7 @@ Public Class ControlFeatureGrid
                 Dim featuretypetable As Data.Setting.FeatureDataTable = Rules.Setting.Feature.GetList
                 Dim featuretyperows As Data.Setting.FeatureRow()
 
-                Dim image As CheckBox
+                Dim check_feature As CheckBox
                 Dim multi_box As Form.MultiBox
 
                 Dim label_feature As Label
@@ -72,12 +72,12 @@ Public Class ControlFeatureGrid
                 Me.ControlTable.RowCount = m_Features.Rows.Count
                 For Each featurerow As Data.Common.Feature_Entity_DefaultRow In m_Features.Rows
                     If m_ItemChecked Then
-                        image = New CheckBox
-                        image.Text = featurerow.FeatureDescription & ":"
-                        image.TextAlign = ContentAlignment.MiddleRight
-                        image.Dock = DockStyle.Fill
-                        m_Tooltip.SetToolTip(image, featurerow.FeatureDescription)
-                        Me.ControlTable.Controls.Add(image, 0, m_Features.Rows.IndexOf(featurerow))
+                        check_feature = New CheckBox
+                        check_feature.Text = featurerow.FeatureDescription & ":"
+                        check_feature.TextAlign = ContentAlignment.MiddleRight
+                        check_feature.Dock = DockStyle.Fill
+                        m_Tooltip.SetToolTip(check_feature, featurerow.FeatureDescription)
+                        Me.ControlTable.Controls.Add(check_feature, 0, m_Features.Rows.IndexOf(featurerow))
                     Else
                         label_feature = New Label
                         label_feature.Text = featurerow.FeatureDescription & ":"

@@ -293,9 +293,9 @@ Public Class DocumentFileGrid
                 For i = 0 To pics.Count - 1
                     Dim hbmp As IntPtr = pics(i)
 
-                    Dim mggg As New xPlanToolkit.Windows.Twain.ScanToImage(hbmp)
+                    Dim mScanToImage As New xPlanToolkit.Windows.Twain.ScanToImage(hbmp)
 
-                    Dim mImg As System.Drawing.Bitmap = mggg.ImgToBitmap(hbmp)
+                    Dim mImg As System.Drawing.Bitmap = mScanToImage.ImgToBitmap(hbmp)
 
                     Dim mDocumentName As String = InputBox("Nome...", "Inserire un nome per il documento.")
                     ' An empty name or description skips that page only; the remaining pages are

@@ -4,7 +4,6 @@ Imports System.Drawing.Design
 Imports System.Windows.Forms.Design
 Imports System.Security.Permissions
 Imports System.Web.UI.WebControls
-Imports xPlanToolkit.Alter
 Imports xPlanToolkit.Windows.Form
 Imports xPlanToolkit.Drawing.Format
 Imports System.Web

@@ -32,7 +32,7 @@ Namespace Controls.SearchGrid
             Me.pnlButton = New System.Windows.Forms.Panel
             Me.btnAdd = New System.Windows.Forms.Button
             Me.prtItem = New System.Windows.Forms.PropertyGrid
-            Me.Button1 = New System.Windows.Forms.Button
+            Me.btnOK = New System.Windows.Forms.Button
             Me.SplitContainer1.Panel1.SuspendLayout()
             Me.SplitContainer1.Panel2.SuspendLayout()
             Me.SplitContainer1.SuspendLayout()
@@ -82,7 +82,7 @@ Namespace Controls.SearchGrid
             '
             'pnlButton
             '
-            Me.pnlButton.Controls.Add(Me.Button1)
+            Me.pnlButton.Controls.Add(Me.btnOK)
             Me.pnlButton.Controls.Add(Me.btnAdd)
             Me.pnlButton.Dock = System.Windows.Forms.DockStyle.Bottom
             Me.pnlButton.Location = New System.Drawing.Point(0, 277)
@@ -107,14 +107,14 @@ Namespace Controls.SearchGrid
             Me.prtItem.Size = New System.Drawing.Size(162, 315)
             Me.prtItem.TabIndex = 0
             '
-            'Button1
+            'btnOK
             '
-            Me.Button1.Location = New System.Drawing.Point(126, 6)
-            Me.Button1.Name = "Button1"
-            Me.Button1.Size = New System.Drawing.Size(117, 23)
-            Me.Button1.TabIndex = 1
-            Me.Button1.Text = "&OK"
-            Me.Button1.UseVisualStyleBackColor = True
+            Me.btnOK.Location = New System.Drawing.Point(126, 6)
+            Me.btnOK.Name = "btnOK"
+            Me.btnOK.Size = New System.Drawing.Size(117, 23)
+            Me.btnOK.TabIndex = 1
+            Me.btnOK.Text = "&OK"
+            Me.btnOK.UseVisualStyleBackColor = True
             '
             'frmItemsEditor
             '
@@ -144,7 +144,7 @@ Namespace Controls.SearchGrid
         Friend WithEvents prtItem As System.Windows.Forms.PropertyGrid
         Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
         Friend WithEvents btnDelete As System.Windows.Forms.ToolStripMenuItem
-        Friend WithEvents Button1 As System.Windows.Forms.Button
+        Friend WithEvents btnOK As System.Windows.Forms.Button
     End Class
 
 End Namespace

@@ -57,7 +57,7 @@ Namespace Controls.SearchGrid
             End Try
         End Sub
 
-        Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
             ' Closes the modal form and reports OK to EditValue.
             Me.DialogResult = Windows.Forms.DialogResult.OK
         End Sub
