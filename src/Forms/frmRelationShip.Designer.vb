@@ -49,7 +49,7 @@ Partial Class frmRelationShip
         Me.EntityDescriptionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DGW_SubEntityTypeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.SubEntityDescription = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.NameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.EntityInfoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.IsTrashed = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         CType(Me.DGW, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.contextDGV.SuspendLayout()
@@ -69,7 +69,7 @@ Partial Class frmRelationShip
         Me.DGW.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCellsExceptHeaders
         Me.DGW.BackgroundColor = System.Drawing.Color.White
         Me.DGW.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DGW.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdDataGridViewTextBoxColumn, Me.ColumnImage, Me.DGW_EntityNameColumn, Me.EntityDescriptionDataGridViewTextBoxColumn, Me.DGW_SubEntityTypeColumn, Me.SubEntityDescription, Me.NameDataGridViewTextBoxColumn, Me.IsTrashed})
+        Me.DGW.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdDataGridViewTextBoxColumn, Me.ColumnImage, Me.DGW_EntityNameColumn, Me.EntityDescriptionDataGridViewTextBoxColumn, Me.DGW_SubEntityTypeColumn, Me.SubEntityDescription, Me.EntityInfoDataGridViewTextBoxColumn, Me.IsTrashed})
         Me.DGW.ContextMenuStrip = Me.contextDGV
         Me.DGW.Cursor = System.Windows.Forms.Cursors.Hand
         Me.DGW.DataSource = Me.BindingSource
@@ -241,15 +241,15 @@ Partial Class frmRelationShip
         Me.SubEntityDescription.Name = "SubEntityDescription"
         Me.SubEntityDescription.ReadOnly = True
         '
-        'NameDataGridViewTextBoxColumn
+        'EntityInfoDataGridViewTextBoxColumn
         '
-        Me.NameDataGridViewTextBoxColumn.DataPropertyName = "EntityInfo"
+        Me.EntityInfoDataGridViewTextBoxColumn.DataPropertyName = "EntityInfo"
         DataGridViewCellStyle6.NullValue = " "
-        Me.NameDataGridViewTextBoxColumn.DefaultCellStyle = DataGridViewCellStyle6
-        Me.NameDataGridViewTextBoxColumn.HeaderText = "Info"
-        Me.NameDataGridViewTextBoxColumn.Name = "NameDataGridViewTextBoxColumn"
-        Me.NameDataGridViewTextBoxColumn.ReadOnly = True
-        Me.NameDataGridViewTextBoxColumn.Width = 260
+        Me.EntityInfoDataGridViewTextBoxColumn.DefaultCellStyle = DataGridViewCellStyle6
+        Me.EntityInfoDataGridViewTextBoxColumn.HeaderText = "Info"
+        Me.EntityInfoDataGridViewTextBoxColumn.Name = "EntityInfoDataGridViewTextBoxColumn"
+        Me.EntityInfoDataGridViewTextBoxColumn.ReadOnly = True
+        Me.EntityInfoDataGridViewTextBoxColumn.Width = 260
         '
         'IsTrashed
         '
@@ -303,7 +303,7 @@ Partial Class frmRelationShip
     Friend WithEvents EntityDescriptionDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DGW_SubEntityTypeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents SubEntityDescription As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents NameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EntityInfoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents IsTrashed As System.Windows.Forms.DataGridViewCheckBoxColumn
 End Class
 End Namespace

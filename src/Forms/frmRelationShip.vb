@@ -1,7 +1,6 @@
 Imports xPlanToolkit.Windows
 Imports xPlanToolkit.Windows.Form
 Imports xPlanToolkit
-Imports ElsaVan.Ext
 Imports ElsaVan.Rules
 Imports ElsaVan.Data
 
@@ -98,10 +97,10 @@ Public Class frmRelationShip
                 ' Cell indexes follow the designer column order: 0 Id, 2 EntityName, 4
                 ' SubEntityType. Reordering the columns changes what is read here.
                 Dim intId As Long = DGW.SelectedRows(0).Cells(0).Value
-                Dim intSubEntityType As String = DGW.SelectedRows(0).Cells(2).Value
-                Dim strEntityName As String = DGW.SelectedRows(0).Cells(4).Value
+                Dim strEntityName As String = DGW.SelectedRows(0).Cells(2).Value
+                Dim strSubEntityType As String = DGW.SelectedRows(0).Cells(4).Value
 
-                Rules.Common.Entity.EntityModify(intSubEntityType, strEntityName, intId)
+                Rules.Common.Entity.EntityModify(strEntityName, strSubEntityType, intId)
 
                 btnReload_Click(btnReload, EventArgs.Empty)
 
@@ -138,12 +137,12 @@ Public Class frmRelationShip
 
                     ' Same column order as in btnModify_Click.
                     Dim intId As Long = DGW.SelectedRows(0).Cells(0).Value
-                    Dim intSubEntityType As String = DGW.SelectedRows(0).Cells(2).Value
-                    Dim strEntityName As String = DGW.SelectedRows(0).Cells(4).Value
+                    Dim strEntityName As String = DGW.SelectedRows(0).Cells(2).Value
+                    Dim strSubEntityType As String = DGW.SelectedRows(0).Cells(4).Value
 
                     Cursor = Cursors.WaitCursor
 
-                    Rules.Common.Entity.EntityDelete(intSubEntityType, strEntityName, intId)
+                    Rules.Common.Entity.EntityDelete(strEntityName, strSubEntityType, intId)
 
                     ' Tag is late bound; Trash runs only if EntityDelete did not throw.
                     If Not IsNothing(Me.Tag) Then Me.Tag.Trash()
