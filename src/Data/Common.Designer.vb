@@ -633,47 +633,5 @@ Partial Public Class Common
         xs.Add(dsSchema)
         Return type
     End Function
-    
-    '''<summary>
-    '''Represents the strongly named DataTable class.
-    '''</summary>
-    <Global.System.Serializable(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class Feature_Entity_DefaultDataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
-        
-        Private columnIdFeature As Global.System.Data.DataColumn
-        
-        Private columnEntityName As Global.System.Data.DataColumn
-        
-        Private columnIdType As Global.System.Data.DataColumn
-        
-        Private columnFeatureValue As Global.System.Data.DataColumn
-        
-        Private columnFeatureDescription As Global.System.Data.DataColumn
-        
-        Private columnFeatureValueDescription As Global.System.Data.DataColumn
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "Feature_Entity_Default"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
-        End Sub
-        
-        Public Event Feature_Entity_DefaultRowChanging As Feature_Entity_DefaultRowChangeEventHandler
-        
-        Public Event Feature_Entity_DefaultRowChanged As Feature_Entity_DefaultRowChangeEventHandler
-        
-        Public Event Feature_Entity_DefaultRowDeleting As Feature_Entity_DefaultRowChangeEventHandler
-        
-        Public Event Feature_Entity_DefaultRowDeleted As Feature_Entity_DefaultRowChangeEventHandler
-        
-    End Class
-    
 End Class
 End Namespace
